@@ -1,0 +1,152 @@
+Partial Public Class MDIParent1
+    Inherits System.Windows.Forms.Form
+
+    Private Sub CropToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CropToolStripMenuItem.Click
+        frmCrop.Show()
+
+    End Sub
+End Class
+Module Module1
+    Public Declare Function LoadCursorFromFile Lib "USER32.DLL" Alias "LoadCursorFromFileA" (ByVal lpFileName As String) As IntPtr
+
+
+    Public i As Integer = 0
+    Public G As Graphics
+    Public dashPen As New Pen(Color.Silver, 1)
+    Public historyPath = My.Computer.FileSystem.SpecialDirectories.Temp
+    Public myPath As String = My.Application.Info.DirectoryPath
+    Public isSaved As Boolean = True
+    Public paste As Bitmap
+    Public pasteLocation As Rectangle
+    Public OffsetX, OffsetY As Integer
+    Public bmap As Bitmap
+    Public zoomFactor As Double
+    Public OrginalImgWidth As Integer
+    Public OrginalImgHeight As Integer
+
+    '===================History==================
+    Public Sub AddtoHistory(ByVal HistoryName As String)
+
+        isSaved = False
+        ' The counter is raised before saving, so the first snapshot is 1.pic and file names are
+        ' not reused within a run.
+        historyNumbber = historyNumbber + 1
+        Form1.Pic1.Image.Save(historyPath & "\Photo\" & historyNumbber & ".pic")
+
+        ' Paths and names are always added together, keeping both lists index-aligned.
+        frmHistory.ListHistory.Items.Add(historyPath & "\Photo\" & historyNumbber & ".pic")
+
+        frmHistory.ListName.Items.Add(HistoryName)
+
+        frmHistory.ListHistory.SelectedIndex = frmHistory.ListHistory.Items.Count - 1
+
+        frmHistory.ListName.SelectedIndex = frmHistory.ListName.Items.Count - 1
+
+        MDIParent1.RedoToolStripMenuItem1.Enabled = False
+
+    End Sub
+    Public Sub undo()
+        On Error Resume Next
+        ' Only ListName's selection moves here. The file loaded is whatever ListHistory.Text holds
+        ' at that moment.
+        frmHistory.ListName.SelectedIndex = frmHistory.ListName.SelectedIndex - 1
+        Form1.Pic1.Image = Image.FromFile(frmHistory.ListHistory.Text)
+        MDIParent1.RedoToolStripMenuItem1.Enabled = True
+        ' The image was replaced, so G must be rebuilt or drawing would go to the old bitmap.
+        G = Graphics.FromImage(Form1.Pic1.Image)
+    End Sub
+    Public Sub Redo()
+        Try
+            ' Stepping past the last entry throws, and the Catch then disables Redo.
+            frmHistory.ListName.SelectedIndex = frmHistory.ListName.SelectedIndex + 1
+            Form1.Pic1.Image = Image.FromFile(frmHistory.ListHistory.Text)
+            G = Graphics.FromImage(Form1.Pic1.Image)
+        Catch ex As Exception
+            MDIParent1.RedoToolStripMenuItem1.Enabled = False
+
+        End Try
+
+
+    End Sub
+
+    '=================Paint Tools=================
+    Public dragging As Boolean = False
+    Public myCommand As String
+    Public OldX As Integer
+    Public OldY As Integer
+    Public x1, y1, x2, y2 As Integer
+    Public m_X1, m_X2, m_Y1, m_Y2 As Integer
+    Public myTool As String
+    Public myColor, myEraserColor As Color
+    Public myFont As Font
+    Public myBrush, myBackBrush As Brush
+    Public Fill, Regular, Shadow, Reflect As Boolean
+    Public myStyle As String
+    Public textrueImg As Image
+    Public historyNumbber As Integer
+    Public myPen As Pen
+    Public gradBrush As System.Drawing.Drawing2D.LinearGradientBrush
+    Public rect As Rectangle
+    Public SelectRect As Rectangle
+    Public filterDemand As String
+    '===================================zoom============================================
+    Public Sub Zoom(ByVal factor As Double)
+        zoomFactor = factor
+        ' Scales the current size, not the original, so steps compound: a 100 px width at 1 goes
+        ' to 125, then to 188 rather than 150.
+        Form1.Pic1.Width *= factor
+        Form1.Pic1.Height *= factor
+        Form1.Height = Form1.Pic1.Height
+        Form1.Width = Form1.Pic1.Width
+    End Sub
+    Public Sub ZoomP()
+        ' Steps run from 0.25 to 2 in quarters. A value outside that list, including 2 here, is
+        ' left unchanged.
+        Select Case zoomFactor
+            Case 0.25
+                zoomFactor = 0.5
+            Case 0.5
+                zoomFactor = 0.75
+            Case 0.75
+                zoomFactor = 1
+            Case 1
+                zoomFactor = 1.25
+            Case 1.25
+                zoomFactor = 1.5
+            Case 1.5
+                zoomFactor = 1.75
+            Case 1.75
+                zoomFactor = 2
+
+        End Select
+
+        Zoom(zoomFactor)
+    End Sub
+    Public Sub ZoomN()
+        Select Case zoomFactor
+            Case 0.5
+                zoomFactor = 0.25
+            Case 0.75
+                zoomFactor = 0.5
+            Case 1
+                zoomFactor = 0.75
+            Case 1.25
+                zoomFactor = 1
+            Case 1.5
+                zoomFactor = 1.25
+            Case 1.75
+                zoomFactor = 1.5
+            Case 2
+                zoomFactor = 1.75
+        End Select
+
+        Zoom(zoomFactor)
+    End Sub
+    Public Sub MakeTransparent()
+        ' The change is made on a copy, which is then shown and recorded.
+        bmap = New Bitmap(Form1.Pic1.Image)
+        bmap.MakeTransparent(myColor)
+        Form1.Pic1.Image = bmap
+        AddtoHistory("MakeTransparent")
+    End Sub
+End Module

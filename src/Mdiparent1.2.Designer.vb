@@ -1,0 +1,54 @@
+Partial Class MDIParent1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RotateRightToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FlipHorizontalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FlipVerticalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZoomToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NormalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ColorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MakeTransToolSMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TransToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectedToolButton As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents FillToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripStatusLbXY As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents RegularToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReflectTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents myForeColor As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ShadowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents myBackColor As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BottomToolStripPanel As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents TopToolStripPanel As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents RightToolStripPanel As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents LeftToolStripPanel As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents ContentPanel As System.Windows.Forms.ToolStripContentPanel
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HistoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EffectToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents panelToolBox As System.Windows.Forms.Panel
+    Friend WithEvents ButHand As System.Windows.Forms.Button
+    Friend WithEvents ButFloodfill As System.Windows.Forms.Button
+    Friend WithEvents ButPolygon As System.Windows.Forms.Button
+    Friend WithEvents ButMove As System.Windows.Forms.Button
+    Friend WithEvents ButEllipse As System.Windows.Forms.Button
+    Friend WithEvents ButReg As System.Windows.Forms.Button
+    Friend WithEvents ButLine As System.Windows.Forms.Button
+    Friend WithEvents ButTxt As System.Windows.Forms.Button
+    Friend WithEvents ButBrush As System.Windows.Forms.Button
+    Friend WithEvents ButPen As System.Windows.Forms.Button
+    Friend WithEvents ButPicker As System.Windows.Forms.Button
+    Friend WithEvents ButEraser As System.Windows.Forms.Button
+    Friend WithEvents ButCursor As System.Windows.Forms.Button
+    Friend WithEvents ButSelect As System.Windows.Forms.Button
+    Friend WithEvents ToolboxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripStyle As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents GradientToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HorizontalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VerticalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextureToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NoStyleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FDiagonalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class
