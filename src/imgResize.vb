@@ -1,0 +1,30 @@
+''' <summary>
+''' Image > Image size: redraws the picture in Form1.Pic1 at the width and height typed in.
+''' </summary>
+Public Class imgResize
+
+    Private Sub ButOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButOK.Click
+        Dim w, h As Integer
+        Try
+            w = CInt(TextBox1.Text)
+            h = CInt(TextBox2.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Exit Sub
+        End Try
+
+        Form1.Pic1.Image = New Bitmap(Form1.Pic1.Image, w, h)
+        ' The state follows the new picture as it does after Open.
+        G = Graphics.FromImage(Form1.Pic1.Image)
+        bmap = New Bitmap(Form1.Pic1.Image)
+        x1 = 0 : y1 = 0 : x2 = w : y2 = h
+        Form1.Width = w
+        Form1.Height = h
+        AddtoHistory("Resize")
+        Me.Close()
+    End Sub
+
+    Private Sub ButCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButCancel.Click
+        Me.Close()
+    End Sub
+End Class
