@@ -8,7 +8,7 @@ Imports System.Drawing
 Public Class Form1
     Dim m_PanStartPoint As New Point
     Dim Oldi, Oldj As Integer
-    Private pasteLocation As Point
+    Friend pasteLocation As Point
     Private clipbrdBmp As Image
     Dim mtxt As Point
     Dim m_CroppedBm As Bitmap
@@ -153,6 +153,45 @@ Public Class Form1
 
     Private Sub Pic1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Pic1.MouseLeave
         MDIParent1.ToolStripStatusLbXY.Text = Nothing
+    End Sub
+
+    Private Sub PictureBox1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ' The press point is where the drag tools measure and draw from.
+        OldX = e.X : OldY = e.Y
+        m_X1 = e.X : m_Y1 = e.Y
+        m_PanStartPoint = e.Location
+        Select Case myTool
+            Case "Text"
+                mtxt = e.Location
+            Case "Paste"
+                If New Rectangle(pasteLocation, paste.Size).Contains(e.Location) Then
+                    dragging = True
+                    OffsetX = pasteLocation.X - e.X
+                    OffsetY = pasteLocation.Y - e.Y
+                End If
+            Case "Picker"
+                ' The colour box passes the colour on to the sliders, myColor and myBrush.
+                FrmColor.ColorBox.BackColor = CType(Pic1.Image, Bitmap).GetPixel(CInt(e.X / zoomFactor), CInt(e.Y / zoomFactor))
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Sets down what is only previewed on screen: the Text tool's string or the pasted picture.
+    ''' </summary>
+    Private Sub ApplyChanges()
+        If myTool = "Text" Then
+            DrawString()
+            ' The Shadow style records its own history entry.
+            If Regular OrElse Reflect Then AddtoHistory(myTool)
+        ElseIf myTool = "Paste" Then
+            G.DrawImage(paste, pasteLocation)
+            AddtoHistory(myTool)
+        End If
+        Pic1.Refresh()
+    End Sub
+
+    Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        If e.KeyCode = Keys.Enter Then ApplyChanges()
     End Sub
 
     Private Sub PictureBox1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic1.MouseMove

@@ -383,6 +383,15 @@ Partial Public Class MDIParent1
         End If
     End Sub
 
+    Private Sub PasteToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem1.Click
+        If Clipboard.ContainsImage Then
+            paste = Clipboard.GetImage
+            myTool = "Paste"
+            Form1.pasteLocation = Point.Empty
+            Form1.Pic1.Refresh()
+        End If
+    End Sub
+
     Private Sub MakeTransToolSMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MakeTransToolSMenuItem.Click
         MakeTransparent()
     End Sub
