@@ -195,6 +195,10 @@ Partial Class FrmColor
 		CType(Me.DimGray, System.ComponentModel.ISupportInitialize).BeginInit()
 		CType(Me.White, System.ComponentModel.ISupportInitialize).BeginInit()
 		CType(Me.Transparent, System.ComponentModel.ISupportInitialize).BeginInit()
+		Me.BlueBar.Maximum = 255
+		Me.GreenBar.Maximum = 255
+		Me.RedBar.Maximum = 255
+		Me.AlphaBar.Maximum = 255
 		Me.SuspendLayout()
 		'
 		'ColorDialog1
@@ -314,7 +318,6 @@ Partial Class FrmColor
 		Me.BlueBar.AutoSize = False
 		Me.BlueBar.BackColor = System.Drawing.Color.AliceBlue
 		Me.BlueBar.Location = New System.Drawing.Point(82, 138)
-		Me.BlueBar.Maximum = 255
 		Me.BlueBar.Name = "BlueBar"
 		Me.BlueBar.Size = New System.Drawing.Size(137, 25)
 		Me.BlueBar.TabIndex = 20
@@ -325,7 +328,6 @@ Partial Class FrmColor
 		Me.GreenBar.AutoSize = False
 		Me.GreenBar.BackColor = System.Drawing.Color.AliceBlue
 		Me.GreenBar.Location = New System.Drawing.Point(82, 107)
-		Me.GreenBar.Maximum = 255
 		Me.GreenBar.Name = "GreenBar"
 		Me.GreenBar.Size = New System.Drawing.Size(137, 25)
 		Me.GreenBar.TabIndex = 19
@@ -336,7 +338,6 @@ Partial Class FrmColor
 		Me.RedBar.AutoSize = False
 		Me.RedBar.BackColor = System.Drawing.Color.AliceBlue
 		Me.RedBar.Location = New System.Drawing.Point(82, 76)
-		Me.RedBar.Maximum = 255
 		Me.RedBar.Name = "RedBar"
 		Me.RedBar.Size = New System.Drawing.Size(137, 25)
 		Me.RedBar.TabIndex = 18
@@ -347,7 +348,6 @@ Partial Class FrmColor
 		Me.AlphaBar.AutoSize = False
 		Me.AlphaBar.BackColor = System.Drawing.Color.AliceBlue
 		Me.AlphaBar.Location = New System.Drawing.Point(82, 41)
-		Me.AlphaBar.Maximum = 255
 		Me.AlphaBar.Name = "AlphaBar"
 		Me.AlphaBar.Size = New System.Drawing.Size(137, 25)
 		Me.AlphaBar.TabIndex = 17
