@@ -270,7 +270,7 @@ Partial Public Class MDIParent1
         SelectedToolButton.Image = ButPen.Image
         ' Custom cursors load from the data folder under myPath, so these .cur files must be
         ' present there.
-        Form1.Cursor = New Cursor(LoadCursorFromFile(myPath & "\data\Pencil.cur"))
+        Form1.Cursor = New Cursor(LoadCursorFromFile(myPath & "/data/Pencil.cur"))
         FillToolStripMenuItem.Visible = False
         ReflectTextToolStripMenuItem.Visible = False
         RegularToolStripMenuItem.Visible = False
@@ -281,7 +281,7 @@ Partial Public Class MDIParent1
         myTool = "Brush"
         i = 0
         SelectedToolButton.Image = ButBrush.Image
-        Form1.Cursor = New Cursor(LoadCursorFromFile(myPath & "\data\Brush.cur"))
+        Form1.Cursor = New Cursor(LoadCursorFromFile(myPath & "/data/Brush.cur"))
         FillToolStripMenuItem.Visible = False
         ReflectTextToolStripMenuItem.Visible = False
         RegularToolStripMenuItem.Visible = False
@@ -292,7 +292,7 @@ Partial Public Class MDIParent1
         myTool = "Eraser"
         i = 0
         SelectedToolButton.Image = ButEraser.Image
-        Form1.Cursor = New Cursor(LoadCursorFromFile(myPath & "\data\Eraser.cur"))
+        Form1.Cursor = New Cursor(LoadCursorFromFile(myPath & "/data/Eraser.cur"))
         FillToolStripMenuItem.Visible = False
         ReflectTextToolStripMenuItem.Visible = False
         RegularToolStripMenuItem.Visible = False
@@ -303,7 +303,7 @@ Partial Public Class MDIParent1
         myTool = "Picker"
         i = 0
         SelectedToolButton.Image = ButPicker.Image
-        Form1.Cursor = New Cursor(LoadCursorFromFile(myPath & "\data\Picker.cur"))
+        Form1.Cursor = New Cursor(LoadCursorFromFile(myPath & "/data/Picker.cur"))
         FillToolStripMenuItem.Visible = False
         ReflectTextToolStripMenuItem.Visible = False
         RegularToolStripMenuItem.Visible = False
@@ -375,7 +375,7 @@ Partial Public Class MDIParent1
         myTool = "Move"
         i = 0
         SelectedToolButton.Image = ButMove.Image
-        Form1.Cursor = New Cursor(LoadCursorFromFile(myPath & "\data\Move.cur"))
+        Form1.Cursor = New Cursor(LoadCursorFromFile(myPath & "/data/Move.cur"))
         FillToolStripMenuItem.Visible = False
         ReflectTextToolStripMenuItem.Visible = False
         RegularToolStripMenuItem.Visible = False
@@ -397,7 +397,7 @@ Partial Public Class MDIParent1
         myTool = "Floodfill"
         i = 0
         SelectedToolButton.Image = ButFloodfill.Image
-        Form1.Cursor = New Cursor(LoadCursorFromFile(myPath & "\data\FloodFill.cur"))
+        Form1.Cursor = New Cursor(LoadCursorFromFile(myPath & "/data/FloodFill.cur"))
         FillToolStripMenuItem.Visible = False
         ReflectTextToolStripMenuItem.Visible = False
         RegularToolStripMenuItem.Visible = False
@@ -408,7 +408,7 @@ Partial Public Class MDIParent1
         myTool = "Hand"
         i = 0
         SelectedToolButton.Image = ButHand.Image
-        Form1.Cursor = New Cursor(LoadCursorFromFile(myPath & "\data\hand.cur"))
+        Form1.Cursor = New Cursor(LoadCursorFromFile(myPath & "/data/hand.cur"))
         FillToolStripMenuItem.Visible = False
         ReflectTextToolStripMenuItem.Visible = False
         RegularToolStripMenuItem.Visible = False
@@ -419,7 +419,7 @@ Partial Public Class MDIParent1
         myTool = "Crop"
         i = 0
         SelectedToolButton.Image = ButCrop.Image
-        Form1.Cursor = New Cursor(LoadCursorFromFile(myPath & "\data\crop.cur"))
+        Form1.Cursor = New Cursor(LoadCursorFromFile(myPath & "/data/crop.cur"))
         FillToolStripMenuItem.Visible = False
         ReflectTextToolStripMenuItem.Visible = False
         RegularToolStripMenuItem.Visible = False

@@ -241,7 +241,7 @@ Partial Public Class MDIParent1
         ' block closing.
         On Error Resume Next
         ' Removes the Photo folder under historyPath together with everything in it.
-        My.Computer.FileSystem.DeleteDirectory(historyPath & "\Photo", _
+        My.Computer.FileSystem.DeleteDirectory(historyPath & "/Photo", _
         FileIO.DeleteDirectoryOption.DeleteAllContents)
     End Sub
 
@@ -282,7 +282,7 @@ Partial Public Class MDIParent1
             .MdiParent = Me
         End With
         ' This folder is deleted again with its contents when the window closes.
-        My.Computer.FileSystem.CreateDirectory(historyPath & "\Photo")
+        My.Computer.FileSystem.CreateDirectory(historyPath & "/Photo")
 
         ' Command() returns the raw argument string, and an empty string means the program was
         ' started without a file.
@@ -347,7 +347,7 @@ Partial Public Class MDIParent1
 
     Private Sub ContentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsToolStripMenuItem.Click
         Try
-            System.Diagnostics.Process.Start(myPath & "\Help\hlp.html")
+            System.Diagnostics.Process.Start(myPath & "/Help/hlp.html")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -463,7 +463,7 @@ Partial Public Class MDIParent1
 
     Private Sub IndexToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IndexToolStripMenuItem.Click
         Try
-            System.Diagnostics.Process.Start(myPath & "\Help\hlp.html")
+            System.Diagnostics.Process.Start(myPath & "/Help/hlp.html")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -31,10 +31,10 @@ Module Module1
         ' The counter is raised before saving, so the first snapshot is 1.pic and file names are
         ' not reused within a run.
         historyNumbber = historyNumbber + 1
-        Form1.Pic1.Image.Save(historyPath & "\Photo\" & historyNumbber & ".pic")
+        Form1.Pic1.Image.Save(historyPath & "/Photo/" & historyNumbber & ".pic")
 
         ' Paths and names are always added together, keeping both lists index-aligned.
-        frmHistory.ListHistory.Items.Add(historyPath & "\Photo\" & historyNumbber & ".pic")
+        frmHistory.ListHistory.Items.Add(historyPath & "/Photo/" & historyNumbber & ".pic")
 
         frmHistory.ListName.Items.Add(HistoryName)
 
