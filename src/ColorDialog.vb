@@ -475,6 +475,7 @@ Public Class ColorDialog
                 End If
             Catch ex As Exception
                 MsgBox("An integer between 0 and 255 is required.", vbExclamation)
+                Exit Sub
             End Try
             ' no need to parse colors, FromArgb does the work
             ColorDialog1.Color = Color.FromArgb(myAlpha, ColorDialog1.Color.R, ColorDialog1.Color.G, ColorDialog1.Color.B)

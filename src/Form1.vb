@@ -146,8 +146,10 @@ Public Class Form1
     End Sub
     Private Sub PictureBox1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic1.MouseDoubleClick
         Pic1.Refresh()
-        ' Resets the working region to the whole image and drops back to the cursor tool.
+        ' Resets the working region and the clip to the whole image and drops back to the cursor
+        ' tool.
         x1 = 0 : y1 = 0 : x2 = Pic1.Image.Width : y2 = Pic1.Image.Height
+        G.ResetClip()
         myTool = "Cursor"
     End Sub
 
@@ -338,9 +340,11 @@ Public Class Form1
                     OldY = e.Y
                 Case "Eraser"
                     Pic1.Refresh() : Pic1.CreateGraphics.DrawRectangle(dashPen, SelectRect)
-                    ' Erasing paints with myEraserColor; it does not make pixels transparent.
+                    ' Erasing copies myEraserColor onto the pixels, so a transparent eraser clears them.
                     Dim eraserPen As New Pen(myEraserColor, MDIParent1.SizeBox.Text)
+                    G.CompositingMode = Drawing2D.CompositingMode.SourceCopy
                     G.DrawLine(eraserPen, OldX, OldY, e.X, e.Y)
+                    G.CompositingMode = Drawing2D.CompositingMode.SourceOver
                     OldX = e.X
                     OldY = e.Y
                 Case "Text"

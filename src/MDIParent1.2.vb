@@ -385,7 +385,7 @@ Partial Public Class MDIParent1
     Private Sub ButPolygon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButPolygon.Click
         myTool = "Polygon"
         i = 0
-        SelectedToolButton.Image = ButLine.Image
+        SelectedToolButton.Image = ButPolygon.Image
         Form1.Cursor = Cursors.Cross
         FillToolStripMenuItem.Visible = False
         ReflectTextToolStripMenuItem.Visible = False
