@@ -59,7 +59,6 @@ Partial Public Class MDIParent1
                                      "JPEG Files (*.JPEG;*.JPG;*.JPE)|*.JPG|" & _
                                      "CompuServe GIF Files (*.GIF)|*.GIF|" & _
                                      "PNG Files (*.PNG)|*.PNG"
-            bmap = New Bitmap(CInt(bmap.Width * zoomFactor), CInt(bmap.Height * zoomFactor)) 'Bitmap via Zoom
             If SaveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 strFileName = SaveFileDialog1.FileName
                 ' A name the user typed with an extension is kept as it is. The data format still
@@ -177,9 +176,6 @@ Partial Public Class MDIParent1
             ' The effect panel starts where the colour panel's height ends, so it sits under the
             ' colour panel.
             FrmCEffect.Top = FrmColor.Height
-            ' Both tabs start disabled each time the panel is shown from this menu.
-            FrmCEffect.TabPage1.Enabled = (False)
-            FrmCEffect.TabPage2.Enabled = (False)
             FrmCEffect.Show()
         ElseIf EffectToolStripMenuItem.CheckState = CheckState.Unchecked Then
             FrmCEffect.Hide()
@@ -214,10 +210,9 @@ Partial Public Class MDIParent1
 
 #Region "Image"
     Private Sub RotateLeftToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RotateLeftToolStripMenuItem.Click
-        ' The history entry is added before the image is changed.
-        Call AddtoHistory("Rotate CW")
-        Form1.Pic1.Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
+        Form1.Pic1.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
         Form1.Pic1.Refresh()
+        Call Rotated("Rotate CW")
         ' A quarter turn swaps width and height, so the child form is resized to the new image
         ' size. For example, 800x600 becomes 600x800.
         Form1.Width = Form1.Pic1.Image.Width
@@ -225,24 +220,36 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub RotateRightToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RotateRightToolStripMenuItem.Click
-        Call AddtoHistory("Rotate CCW")
-        Form1.Pic1.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
+        Form1.Pic1.Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
         Form1.Pic1.Refresh()
+        Call Rotated("Rotate CCW")
         Form1.Width = Form1.Pic1.Image.Width
         Form1.Height = Form1.Pic1.Image.Height
     End Sub
 
     Private Sub FlipHorizontalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FlipHorizontalToolStripMenuItem.Click
-        Call AddtoHistory("Flip Horizontal")
         Form1.Pic1.Image.RotateFlip(RotateFlipType.RotateNoneFlipX)
         Form1.Pic1.Refresh()
+        Call Rotated("Flip Horizontal")
     End Sub
 
     Private Sub FlipVerticalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FlipVerticalToolStripMenuItem.Click
-        Call AddtoHistory("Flip Vertical")
         ' Rotating 180 degrees and then flipping on X gives the same result as a vertical flip.
         Form1.Pic1.Image.RotateFlip(RotateFlipType.Rotate180FlipX)
         Form1.Pic1.Refresh()
+        Call Rotated("Flip Vertical")
+    End Sub
+
+    ''' <summary>
+    ''' After a turn or flip, G, bmap and the working range follow the new picture as they do after
+    ''' Open, and the change is recorded.
+    ''' </summary>
+    Private Sub Rotated(ByVal HistoryName As String)
+        G = Graphics.FromImage(Form1.Pic1.Image)
+        bmap = New Bitmap(Form1.Pic1.Image)
+        x1 = 0 : y1 = 0
+        x2 = Form1.Pic1.Image.Width : y2 = Form1.Pic1.Image.Height
+        AddtoHistory(HistoryName)
     End Sub
 #End Region
 
@@ -451,11 +458,10 @@ Partial Public Class MDIParent1
                 For x As Integer = x1 + Scl + 1 To x2 - Scl - 1
                     ' R is a Byte, so it is widened with CInt before subtracting; Byte minus Byte
                     ' stays a Byte in VB and throws an overflow when the neighbour is brighter.
-                    ' Each channel becomes c + k*(c - n), with n the upper-left neighbour, k = 0.5
-                    ' for red and blue and 0.7 for green. For c = 100 and n = 80, red gives 110
-                    ' and green gives 114.
+                    ' Each channel becomes c + k*(c - n), with n the upper-left neighbour and k = 0.5
+                    ' for all three, so grey stays grey. For c = 100 and n = 80 each gives 110.
                     r = CInt(cod.GetPixel(x, y).R + 0.5 * (CInt(cod.GetPixel(x, y).R) - (cod.GetPixel(x - sr, y - Scl).R)))
-                    g = CInt(cod.GetPixel(x, y).G + 0.7 * (CInt(cod.GetPixel(x, y).G) - (cod.GetPixel(x - sr, y - Scl).G)))
+                    g = CInt(cod.GetPixel(x, y).G + 0.5 * (CInt(cod.GetPixel(x, y).G) - (cod.GetPixel(x - sr, y - Scl).G)))
                     b = CInt(cod.GetPixel(x, y).B + 0.5 * (CInt(cod.GetPixel(x, y).B) - (cod.GetPixel(x - sr, y - Scl).B)))
                     ' Clamp to 0..255 before Color.FromArgb, which throws outside that range. For
                     ' c = 250 and n = 100, red gives 325, which becomes 255.

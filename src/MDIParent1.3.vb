@@ -128,8 +128,8 @@ Partial Public Class MDIParent1
         ProgressBar1.Visible = True
         Try
             With ScanLine
-                For Y = y1 + 1 To y2 - 1
-                    For X = x1 + 1 To x2 - 1
+                For Y = y1 To y2 - 1
+                    For X = x1 To x2 - 1
                         R3 = .GetPixel(X, Y).R
                         G3 = .GetPixel(X, Y).G
                         B3 = .GetPixel(X, Y).B
@@ -167,8 +167,8 @@ Partial Public Class MDIParent1
         ProgressBar1.Visible = True
         Try
             With ScanLine
-                For Y = y1 + 1 To y2 - 1
-                    For X = x1 + 1 To x2 - 1
+                For Y = y1 To y2 - 1
+                    For X = x1 To x2 - 1
                         ' Each channel is inverted within 0..255, for example (10, 200, 255)
                         ' becomes (245, 55, 0).
                         R4 = 255 - .GetPixel(X, Y).R
@@ -361,9 +361,8 @@ Partial Public Class MDIParent1
         ' Any error, such as a missing image or an empty selection, makes the copy do nothing.
         On Error Resume Next
         Dim selected As Integer
-        ' The whole image is copied unless both the selection width and height differ from the
-        ' image's.
-        If Form1.Pic1.Image.Width <> SelectRect.Width And Form1.Pic1.Image.Height <> SelectRect.Height Then
+        ' The whole image is copied only when the selection is as wide and as high as the image.
+        If Form1.Pic1.Image.Width <> SelectRect.Width Or Form1.Pic1.Image.Height <> SelectRect.Height Then
             selected = 0
         Else
             selected = 1
@@ -372,11 +371,10 @@ Partial Public Class MDIParent1
         If selected <> 0 Then
             Clipboard.SetDataObject(Form1.Pic1.Image)
         Else
-            ' bmap is drawn from its origin, so the copy holds the top-left SelectRect.Width by
-            ' SelectRect.Height area of bmap.
+            ' The selected area of the picture is drawn at the copy's origin.
             Using bitMap As New Drawing.Bitmap(SelectRect.Width, SelectRect.Height)
                 Using myGraphics As Graphics = Graphics.FromImage(bitMap)
-                    myGraphics.DrawImage(bmap, 0, 0)
+                    myGraphics.DrawImage(Form1.Pic1.Image, New Rectangle(0, 0, SelectRect.Width, SelectRect.Height), SelectRect, GraphicsUnit.Pixel)
                 End Using
                 Clipboard.SetImage(bitMap)
             End Using

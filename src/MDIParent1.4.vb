@@ -92,10 +92,10 @@ Module Module1
     '===================================zoom============================================
     Public Sub Zoom(ByVal factor As Double)
         zoomFactor = factor
-        ' Scales the current size, not the original, so steps compound: a 100 px width at 1 goes
-        ' to 125, then to 188 rather than 150.
-        Form1.Pic1.Width *= factor
-        Form1.Pic1.Height *= factor
+        ' The picture is shown at factor times its own size; at 1 the box fits the picture again.
+        Form1.Pic1.SizeMode = IIf(factor = 1, PictureBoxSizeMode.AutoSize, PictureBoxSizeMode.StretchImage)
+        Form1.Pic1.Width = CInt(Form1.Pic1.Image.Width * factor)
+        Form1.Pic1.Height = CInt(Form1.Pic1.Image.Height * factor)
         Form1.Height = Form1.Pic1.Height
         Form1.Width = Form1.Pic1.Width
     End Sub

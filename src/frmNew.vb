@@ -2,20 +2,23 @@ Option Strict On
 Public Class FrmNew
     Private Sub ButOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButOK.Click
         MDIParent1.Enabled = True
-        Form1.Close()
-
-        frmHistory.ListHistory.Items.Clear()
-        frmHistory.ListName.Items.Clear()
+        Dim w, h As Integer
 
         Try
             ' CInt throws on non-numeric or out-of-range text; the dialog then stays open, with
-            ' the history already cleared.
-            Form1.Width = CInt(Me.TextW.Text)
-            Form1.Height = CInt(Me.TextH.Text)
+            ' the open picture and its history as they were.
+            w = CInt(Me.TextW.Text)
+            h = CInt(Me.TextH.Text)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
             Exit Sub
         End Try
+
+        Form1.Close()
+        frmHistory.ListHistory.Items.Clear()
+        frmHistory.ListName.Items.Clear()
+        Form1.Width = w
+        Form1.Height = h
 
         If RadioTrans.Checked Then
             ' A new Bitmap starts fully transparent, so nothing is cleared here.
