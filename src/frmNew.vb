@@ -22,10 +22,10 @@ Public Class FrmNew
 
         If RadioTrans.Checked Then
             ' A new Bitmap starts fully transparent, so nothing is cleared here.
-            Form1.Pic1.Image = New Bitmap(Form1.Width, Form1.Height)
+            Form1.Pic1.Image = New Bitmap(w, h)
             G = Graphics.FromImage(Form1.Pic1.Image)
         Else
-            Form1.Pic1.Image = New Bitmap(Form1.Width, Form1.Height)
+            Form1.Pic1.Image = New Bitmap(w, h)
             G = Graphics.FromImage(Form1.Pic1.Image)
             G.Clear(Color.White)
             Form1.Pic1.BackgroundImage = Nothing
