@@ -241,11 +241,10 @@ Partial Public Class MDIParent1
     End Sub
 
     ''' <summary>
-    ''' After a turn or flip, G, bmap and the working range follow the new picture as they do after
-    ''' Open, and the change is recorded.
+    ''' After a turn or flip, bmap and the working range follow the new picture as they do after
+    ''' Open, and the change is recorded (the History panel then reloads the picture and G).
     ''' </summary>
     Private Sub Rotated(ByVal HistoryName As String)
-        G = Graphics.FromImage(Form1.Pic1.Image)
         bmap = New Bitmap(Form1.Pic1.Image)
         x1 = 0 : y1 = 0
         x2 = Form1.Pic1.Image.Width : y2 = Form1.Pic1.Image.Height

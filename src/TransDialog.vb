@@ -34,7 +34,6 @@ Public Class TransDialog
         End Using
 
         Form1.Pic1.Image = result
-        G = Graphics.FromImage(Form1.Pic1.Image)
         bmap = New Bitmap(Form1.Pic1.Image)
         AddtoHistory("Transparent")
         Me.Close()
