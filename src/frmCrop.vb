@@ -22,8 +22,11 @@ Public Class frmCrop
         NumerictxtWidth.Maximum = Form1.Pic1.Image.Width
         NumerictxtHeight.Maximum = Form1.Pic1.Image.Height
 
+        ' Each change runs refresh, which reads all four boxes back into m_X1 and m_Y1, so the
+        ' start's Y is kept aside while X is set.
+        Dim startY As Integer = m_Y1
         NumerictxtX.Value = m_X1
-        NumerictxtY.Value = m_Y1
+        NumerictxtY.Value = startY
         ' Starts at half the image size, e.g. 800x600 gives 400x300.
         NumerictxtWidth.Value = bmap.Width \ 2
         NumerictxtHeight.Value = bmap.Height \ 2
