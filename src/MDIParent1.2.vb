@@ -228,14 +228,19 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub FlipHorizontalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FlipHorizontalToolStripMenuItem.Click
-        Form1.Pic1.Image.RotateFlip(RotateFlipType.RotateNoneFlipX)
+        ' A quarter turn with a flip, then the quarter turn back, mirrors left to right. Mono's
+        ' libgdiplus ignores a flip without a turn once the picture has been drawn on.
+        Form1.Pic1.Image.RotateFlip(RotateFlipType.Rotate90FlipY)
+        Form1.Pic1.Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
         Form1.Pic1.Refresh()
         Call Rotated("Flip Horizontal")
     End Sub
 
     Private Sub FlipVerticalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FlipVerticalToolStripMenuItem.Click
-        ' Rotating 180 degrees and then flipping on X gives the same result as a vertical flip.
-        Form1.Pic1.Image.RotateFlip(RotateFlipType.Rotate180FlipX)
+        ' Rotating 180 degrees and then flipping on X gives the same result as a vertical flip; it
+        ' is done as a quarter turn with a flip and the quarter turn back, as above.
+        Form1.Pic1.Image.RotateFlip(RotateFlipType.Rotate90FlipX)
+        Form1.Pic1.Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
         Form1.Pic1.Refresh()
         Call Rotated("Flip Vertical")
     End Sub
