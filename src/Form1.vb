@@ -172,8 +172,13 @@ Public Class Form1
                     OffsetY = pasteLocation.Y - e.Y
                 End If
             Case "Picker"
-                ' The colour box passes the colour on to the sliders, myColor and myBrush.
-                FrmColor.ColorBox.BackColor = CType(Pic1.Image, Bitmap).GetPixel(CInt(e.X / zoomFactor), CInt(e.Y / zoomFactor))
+                ' As the colour dialog does, the sliders pass the colour on to the colour box,
+                ' myColor, myBrush and the fore colour button.
+                Dim picked As Color = CType(Pic1.Image, Bitmap).GetPixel(CInt(e.X / zoomFactor), CInt(e.Y / zoomFactor))
+                FrmColor.AlphaBar.Value = picked.A
+                FrmColor.RedBar.Value = picked.R
+                FrmColor.GreenBar.Value = picked.G
+                FrmColor.BlueBar.Value = picked.B
         End Select
     End Sub
 
