@@ -98,6 +98,8 @@ Public Class ToolTests
         Drag(0, 50, 119, 50)
         Assert.Equal(Color.White.ToArgb, Pixel(60, 50).ToArgb)
 
+        Main().ButSelect.PerformClick()
+        Drag(10, 10, 30, 20)
         Mouse("DoubleClick", 60, 60)
         Main().ButLine.PerformClick()
         Drag(0, 50, 119, 50)
