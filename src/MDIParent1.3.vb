@@ -281,6 +281,8 @@ Partial Public Class MDIParent1
         With Form1
             .MdiParent = Me
         End With
+        ' The workspace is the MDI client control, which takes the window's double clicks.
+        AddHandler Controls.OfType(Of MdiClient).First.DoubleClick, AddressOf MDIParent1_DoubleClick
         ' This folder is deleted again with its contents when the window closes.
         My.Computer.FileSystem.CreateDirectory(historyPath & "/Photo")
 
