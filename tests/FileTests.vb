@@ -33,6 +33,17 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Public Sub DoubleClickingTheWorkspaceOpensAFile()
+        Dim file = Path.Combine(folder, "workspace.png")
+        Dim picture As New Bitmap(30, 20)
+        picture.Save(file)
+        isSaved = True
+        Dim workspace = Main().Controls.OfType(Of MdiClient).Single()
+        Answer(Sub() Raise(workspace, "DoubleClick", EventArgs.Empty), file)
+        Assert.Equal("workspace.png", Doc().Text)
+    End Sub
+
+    <Fact>
     Public Sub OpeningAFileThatIsNoImageGivesTheMessage()
         Dim file = Path.Combine(folder, "notes.png")
         System.IO.File.WriteAllText(file, "not a picture")
