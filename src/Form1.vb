@@ -174,7 +174,7 @@ Public Class Form1
             Case "Picker"
                 ' As the colour dialog does, the sliders pass the colour on to the colour box,
                 ' myColor, myBrush and the fore colour button.
-                Dim picked As Color = CType(Pic1.Image, Bitmap).GetPixel(CInt(e.X / zoomFactor), CInt(e.Y / zoomFactor))
+                Dim picked As Color = CType(Pic1.Image, Bitmap).GetPixel(Int(e.X / zoomFactor), Int(e.Y / zoomFactor))
                 FrmColor.AlphaBar.Value = picked.A
                 FrmColor.RedBar.Value = picked.R
                 FrmColor.GreenBar.Value = picked.G
