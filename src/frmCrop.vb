@@ -54,8 +54,9 @@ Public Class frmCrop
 
         Using g As Graphics = Graphics.FromImage(m_CroppedBm)
 
-            ' Copies rect from bmap to the canvas origin at the same size, so nothing is scaled.
-            g.DrawImage(bmap, rect1, rect, GraphicsUnit.Pixel)
+            ' Copies rect from the picture, with what was drawn on it, to the canvas origin at the
+            ' same size, so nothing is scaled.
+            g.DrawImage(Form1.Pic1.Image, rect1, rect, GraphicsUnit.Pixel)
 
 
         End Using

@@ -62,9 +62,10 @@ Public Class ImageTests
 
     <Fact>
     Public Sub CropKeepsTheAreaThatTheCropToolStarts()
-        Dim picture As New Bitmap(200, 100)
-        Graphics.FromImage(picture).FillRectangle(Brushes.Red, 30, 20, 5, 5)
-        Open(picture)
+        NewPicture(200, 100)
+        myColor = Color.Red
+        Main().ButLine.PerformClick()
+        Drag(30, 25, 90, 25)
         Main().ButCrop.PerformClick()
         Mouse("Down", 30, 20)
         Main().CropToolStripMenuItem.PerformClick()
@@ -75,8 +76,8 @@ Public Class ImageTests
             .BuOK.PerformClick()
         End With
         Assert.Equal(New Size(50, 40), Doc().Pic1.Image.Size)
-        Assert.Equal(Color.Red.ToArgb, Pixel(0, 0).ToArgb)
-        Assert.Equal(0, Pixel(10, 10).A)
+        Assert.Equal(Color.Red.ToArgb, Pixel(10, 5).ToArgb)
+        Assert.Equal(Color.White.ToArgb, Pixel(10, 10).ToArgb)
     End Sub
 
     <Fact>
