@@ -212,7 +212,7 @@ Partial Public Class MDIParent1
     Private Sub RotateLeftToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RotateLeftToolStripMenuItem.Click
         Form1.Pic1.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
         Form1.Pic1.Refresh()
-        Call Rotated("Rotate CW")
+        Call PictureReplaced("Rotate CW")
         ' A quarter turn swaps width and height, so the child form is resized to the new image
         ' size. For example, 800x600 becomes 600x800.
         Form1.Width = Form1.Pic1.Image.Width
@@ -222,7 +222,7 @@ Partial Public Class MDIParent1
     Private Sub RotateRightToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RotateRightToolStripMenuItem.Click
         Form1.Pic1.Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
         Form1.Pic1.Refresh()
-        Call Rotated("Rotate CCW")
+        Call PictureReplaced("Rotate CCW")
         Form1.Width = Form1.Pic1.Image.Width
         Form1.Height = Form1.Pic1.Image.Height
     End Sub
@@ -233,7 +233,7 @@ Partial Public Class MDIParent1
         Form1.Pic1.Image.RotateFlip(RotateFlipType.Rotate90FlipY)
         Form1.Pic1.Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
         Form1.Pic1.Refresh()
-        Call Rotated("Flip Horizontal")
+        Call PictureReplaced("Flip Horizontal")
     End Sub
 
     Private Sub FlipVerticalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FlipVerticalToolStripMenuItem.Click
@@ -242,14 +242,15 @@ Partial Public Class MDIParent1
         Form1.Pic1.Image.RotateFlip(RotateFlipType.Rotate90FlipX)
         Form1.Pic1.Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
         Form1.Pic1.Refresh()
-        Call Rotated("Flip Vertical")
+        Call PictureReplaced("Flip Vertical")
     End Sub
 
     ''' <summary>
-    ''' After a turn or flip, bmap and the working range follow the new picture as they do after
-    ''' Open, and the change is recorded (the History panel then reloads the picture and G).
+    ''' After a turn, a flip or a new size, bmap and the working range follow the new picture as
+    ''' they do after Open, and the change is recorded (the History panel then reloads the picture,
+    ''' G and the document window's size).
     ''' </summary>
-    Private Sub Rotated(ByVal HistoryName As String)
+    Friend Sub PictureReplaced(ByVal HistoryName As String)
         bmap = New Bitmap(Form1.Pic1.Image)
         x1 = 0 : y1 = 0
         x2 = Form1.Pic1.Image.Width : y2 = Form1.Pic1.Image.Height

@@ -14,11 +14,7 @@ Public Class imgResize
         End Try
 
         Form1.Pic1.Image = New Bitmap(Form1.Pic1.Image, w, h)
-        ' The state follows the new picture as it does after Open; the history entry reloads G
-        ' and sizes the document window.
-        bmap = New Bitmap(Form1.Pic1.Image)
-        x1 = 0 : y1 = 0 : x2 = w : y2 = h
-        AddtoHistory("Resize")
+        MDIParent1.PictureReplaced("Resize")
         Me.Close()
     End Sub
 
