@@ -74,6 +74,8 @@ Public Class Form1
         zoomFactor = 1.0
         If myCommand = "Open" Then
             Try
+                ' A 32-bit copy, so palette and 24-bit pictures can be drawn on and are painted.
+                Pic1.Image = New Bitmap(Pic1.Image)
                 Pic1.Refresh()
                 G = Graphics.FromImage(Pic1.Image)
                 Pic1.Enabled = True

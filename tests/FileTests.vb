@@ -33,6 +33,17 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Public Sub APalettePictureOpensAsOneThatCanBeDrawnOn()
+        Dim said = Answer(Sub() Open(New Bitmap(40, 30, PixelFormat.Format8bppIndexed), "palette.png"))
+        Assert.Empty(said)
+        myColor = Color.Red
+        Main().ButPen.PerformClick()
+        Drag(5, 10, 35, 10)
+        Assert.Equal(Color.Red.ToArgb, Pixel(20, 10).ToArgb)
+        Assert.Equal({"New", "Pen"}, MyProject.Forms.frmHistory.ListName.Items.Cast(Of String))
+    End Sub
+
+    <Fact>
     Public Sub DoubleClickingTheWorkspaceOpensAFile()
         Dim file = Path.Combine(folder, "workspace.png")
         Dim picture As New Bitmap(30, 20)
