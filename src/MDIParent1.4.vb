@@ -33,6 +33,12 @@ Module Module1
         historyNumbber = historyNumbber + 1
         Form1.Pic1.Image.Save(historyPath & "/Photo/" & historyNumbber & ".pic")
 
+        ' Entries after the one shown were undone, so a new edit drops them.
+        While frmHistory.ListName.Items.Count > frmHistory.ListName.SelectedIndex + 1
+            frmHistory.ListName.Items.RemoveAt(frmHistory.ListName.Items.Count - 1)
+            frmHistory.ListHistory.Items.RemoveAt(frmHistory.ListHistory.Items.Count - 1)
+        End While
+
         ' Paths and names are always added together, keeping both lists index-aligned.
         frmHistory.ListHistory.Items.Add(historyPath & "/Photo/" & historyNumbber & ".pic")
 
@@ -46,14 +52,19 @@ Module Module1
 
     End Sub
     Public Sub undo()
-        On Error Resume Next
-        ' Only ListName's selection moves here. The file loaded is whatever ListHistory.Text holds
-        ' at that moment.
-        frmHistory.ListName.SelectedIndex = frmHistory.ListName.SelectedIndex - 1
-        Form1.Pic1.Image = Image.FromFile(frmHistory.ListHistory.Text)
-        MDIParent1.RedoToolStripMenuItem1.Enabled = True
-        ' The image was replaced, so G must be rebuilt or drawing would go to the old bitmap.
-        G = Graphics.FromImage(Form1.Pic1.Image)
+        ' The first entry has nothing before it to go back to.
+        If frmHistory.ListName.SelectedIndex < 1 Then Exit Sub
+        Try
+            ' Only ListName's selection moves here. The file loaded is whatever ListHistory.Text holds
+            ' at that moment.
+            frmHistory.ListName.SelectedIndex = frmHistory.ListName.SelectedIndex - 1
+            Form1.Pic1.Image = Image.FromFile(frmHistory.ListHistory.Text)
+            MDIParent1.RedoToolStripMenuItem1.Enabled = True
+            ' The image was replaced, so G must be rebuilt or drawing would go to the old bitmap.
+            G = Graphics.FromImage(Form1.Pic1.Image)
+        Catch ex As Exception
+            MDIParent1.Status1.Text = "Error: " & ex.Message
+        End Try
     End Sub
     Public Sub Redo()
         Try

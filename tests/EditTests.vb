@@ -17,6 +17,12 @@ Public Class EditTests
         Dim snapshot = CStr(MyProject.Forms.frmHistory.ListHistory.Items(1))
         Assert.Equal(Path.Combine(historyPath, "Photo"), Path.GetDirectoryName(snapshot))
         Assert.True(File.Exists(snapshot))
+
+        Main().UndoToolStripMenuItem1.PerformClick()
+        Drag(0, 20, 39, 20)
+        Main().UndoToolStripMenuItem1.PerformClick()
+        Assert.Equal(Color.White.ToArgb, Pixel(20, 10).ToArgb)
+        Assert.Equal(Color.White.ToArgb, Pixel(20, 20).ToArgb)
     End Sub
 
     <Fact>
