@@ -148,14 +148,14 @@ Public Class FrmCEffect
 
             attributes.SetColorMatrix(RGB)
 
-            G.DrawImage(bmap, rect, 0, 0, Form1.Pic1.Image.Width, Form1.Pic1.Image.Height, _
-            GraphicsUnit.Pixel, attributes)
-
             ' Zeroing the sliders raises ValueChanged on any slider that was not already 0, which
-            ' runs colorBalance again with zero offsets.
+            ' runs colorBalance with zero offsets. It comes first, so the channels drawn below stay.
             TrackBar1.Value = 0
             TrackBar2.Value = 0
             TrackBar3.Value = 0
+
+            G.DrawImage(bmap, rect, 0, 0, Form1.Pic1.Image.Width, Form1.Pic1.Image.Height, _
+            GraphicsUnit.Pixel, attributes)
 
         Catch ex As Exception
             MDIParent1.Status1.Text = "Error: " & ex.Message

@@ -36,6 +36,7 @@ Public Class EffectTests
     Public Sub AChannelCheckBoxDropsThatChannel()
         OpenGrey()
         With MyProject.Forms.FrmCEffect
+            .TrackBar2.Value = 25
             .ChkRed.Checked = False
             Assert.Equal(Color.FromArgb(0, 100, 100).ToArgb, Pixel(5, 5).ToArgb)
             .ChkRed.Checked = True
