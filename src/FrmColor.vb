@@ -371,7 +371,7 @@ Public Class FrmColor
         GreenBar.Value = mColor.G
         BlueBar.Value = mColor.B
 
-        MDIParent1.myForeColor.BackColor = mColor
+        MDIParent1.myForeColor.BackColor = myColor
     End Sub
 
     Private Sub EraserColor_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EraserColor.Click

@@ -10,6 +10,10 @@ Public Class ColorTests
             Assert.Equal(Color.Yellow.ToArgb, myColor.ToArgb)
             Assert.Equal(Color.Yellow.ToArgb, Main().myForeColor.BackColor.ToArgb)
             Assert.Equal("Hex {FF, FF, 0}", .TxtHex.Text)
+            .AlphaBar.Value = 128
+            Raise(.Blue, "Click", EventArgs.Empty)
+            Assert.Equal(Color.FromArgb(128, Color.Blue).ToArgb, Main().myForeColor.BackColor.ToArgb)
+            .AlphaBar.Value = 255
         End With
     End Sub
 
