@@ -685,7 +685,7 @@ Partial Class ColorDialog
         Me.AliceBlue.Size = New System.Drawing.Size(20, 20)
         Me.AliceBlue.TabIndex = 27
         Me.AliceBlue.TabStop = False
-        Me.ToolTip1.SetToolTip(Me.AliceBlue, "LightRed")
+        Me.ToolTip1.SetToolTip(Me.AliceBlue, "AliceBlue")
         '
         'Tomato
         '
