@@ -5,10 +5,12 @@ Public Class FrmNew
         Dim w, h As Integer
 
         Try
-            ' CInt throws on non-numeric or out-of-range text; the dialog then stays open, with
-            ' the open picture and its history as they were.
+            ' CInt throws on non-numeric or out-of-range text, and Bitmap on a size no picture can
+            ' have, such as 0; the dialog then stays open, with the open picture and its history
+            ' as they were.
             w = CInt(Me.TextW.Text)
             h = CInt(Me.TextH.Text)
+            Call New Bitmap(w, h).Dispose()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
             Exit Sub

@@ -11,16 +11,18 @@ Public Class FileTests
     End Sub
 
     <Fact>
-    Public Sub NewRefusesANonNumberAndKeepsTheOpenPicture()
+    Public Sub NewRefusesANonNumberOrZeroAndKeepsTheOpenPicture()
         Dim picture = NewPicture(50, 40)
-        Main().NewToolStripMenuItem.PerformClick()
-        MyProject.Forms.FrmNew.TextW.Text = "abc"
-        Dim said = Answer(Sub() MyProject.Forms.FrmNew.ButOK.PerformClick(), "OK")
-        MyProject.Forms.FrmNew.Close()
-        Assert.Single(said)
-        Assert.Same(picture, Doc())
-        Assert.False(picture.IsDisposed)
-        Assert.Equal(1, MyProject.Forms.frmHistory.ListName.Items.Count)
+        For Each width In {"abc", "0"}
+            Main().NewToolStripMenuItem.PerformClick()
+            MyProject.Forms.FrmNew.TextW.Text = width
+            Dim said = Answer(Sub() MyProject.Forms.FrmNew.ButOK.PerformClick(), "OK")
+            MyProject.Forms.FrmNew.Close()
+            Assert.Single(said)
+            Assert.Same(picture, Doc())
+            Assert.False(picture.IsDisposed)
+            Assert.Equal(1, MyProject.Forms.frmHistory.ListName.Items.Count)
+        Next
     End Sub
 
     <Fact>
