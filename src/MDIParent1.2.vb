@@ -486,12 +486,12 @@ Partial Public Class MDIParent1
                     Form1.Pic1.Refresh()
                 End If
             Next
+            Status1.Text = "Ready"
         Catch err As System.Exception
             Status1.Text = err.Message
         End Try
         Form1.Pic1.Refresh()
         ProgressBar1.Visible = False
-        Status1.Text = "Ready"
         ' This runs whether or not the loop threw, so a partly sharpened image is still added to
         ' the history.
         Call AddtoHistory("Sharpen")

@@ -61,12 +61,12 @@ Partial Public Class MDIParent1
                 Next Y
             End With
 
+            Status1.Text = "Ready"
         Catch ex As Exception
             Status1.Text = ex.Message
         End Try
         Form1.Pic1.Refresh()
         ProgressBar1.Visible = False
-        Status1.Text = "Ready"
         AddtoHistory("Smooth")
     End Sub
 
@@ -107,12 +107,12 @@ Partial Public Class MDIParent1
                 Next Y
             End With
 
+            Status1.Text = "Ready"
         Catch ex As Exception
             Status1.Text = ex.Message
         End Try
         Form1.Pic1.Refresh()
         ProgressBar1.Visible = False
-        Status1.Text = "Ready"
         AddtoHistory("Diffuse")
     End Sub
 
@@ -146,12 +146,12 @@ Partial Public Class MDIParent1
 
                 Next Y
             End With
+            Status1.Text = "Ready"
         Catch ex As Exception
             Status1.Text = "Error: " & ex.Message
         End Try
         Form1.Pic1.Refresh()
         ProgressBar1.Visible = False
-        Status1.Text = "Ready"
         AddtoHistory("GrayScale")
     End Sub
 
@@ -184,12 +184,12 @@ Partial Public Class MDIParent1
 
                 Next Y
             End With
+            Status1.Text = "Ready"
         Catch ex As Exception
             Status1.Text = "Error: " & ex.Message
         End Try
         Form1.Pic1.Refresh()
         ProgressBar1.Visible = False
-        Status1.Text = "Ready"
         AddtoHistory("Negative")
     End Sub
 
