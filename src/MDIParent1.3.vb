@@ -290,10 +290,11 @@ Partial Public Class MDIParent1
         ' started without a file.
         If Command() <> "" Then
             para = Command()
-            ' Drops the first and last character, expecting the path to arrive wrapped in double
-            ' quotes.
-            para = Strings.Left(para, para.Length - 1)
-            para = Strings.Right(para, para.Length - 1)
+            ' Drops the first and last character when the path arrives wrapped in double quotes.
+            If para.StartsWith("""") Then
+                para = Strings.Left(para, para.Length - 1)
+                para = Strings.Right(para, para.Length - 1)
+            End If
             Try
                 Form1.Pic1.Image = Image.FromFile(para)
                 myCommand = "Open"
