@@ -495,9 +495,13 @@ Partial Public Class MDIParent1
             ' The filter is set after the dialog has closed, so it applies from the next time the
             ' dialog opens.
             TextrueOpenFileDialog.Filter = "All Picture Files|*.bmp;*.png;*.jpeg;*.jpg;*.tif;*.tiff|JPEG Files (*.jpeg;*.jpg)|*.jpeg;*.jpg|PNG Files (*.PNG)|*.PNG|Bitmap Files (*.bmp)|*.bmp|All Files|*.*"
-            textrueImg = Image.FromFile(TextrueOpenFileDialog.FileName)
-            ToolStripStyle.Image = textrueImg
-            myStyle = "Texture"
+            Try
+                textrueImg = Image.FromFile(TextrueOpenFileDialog.FileName)
+                ToolStripStyle.Image = textrueImg
+                myStyle = "Texture"
+            Catch ex As Exception
+                Status1.Text = "Error: " & ex.Message
+            End Try
         End If
     End Sub
 
