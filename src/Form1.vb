@@ -348,10 +348,11 @@ Public Class Form1
                 Case "Eraser"
                     Pic1.Refresh() : Pic1.CreateGraphics.DrawRectangle(dashPen, SelectRect)
                     ' Erasing copies myEraserColor onto the pixels, so a transparent eraser clears them.
-                    Dim eraserPen As New Pen(myEraserColor, MDIParent1.SizeBox.Text)
-                    G.CompositingMode = Drawing2D.CompositingMode.SourceCopy
-                    G.DrawLine(eraserPen, OldX, OldY, e.X, e.Y)
-                    G.CompositingMode = Drawing2D.CompositingMode.SourceOver
+                    Using eraserPen As New Pen(myEraserColor, MDIParent1.SizeBox.Text)
+                        G.CompositingMode = Drawing2D.CompositingMode.SourceCopy
+                        G.DrawLine(eraserPen, OldX, OldY, e.X, e.Y)
+                        G.CompositingMode = Drawing2D.CompositingMode.SourceOver
+                    End Using
                     OldX = e.X
                     OldY = e.Y
                 Case "Text"

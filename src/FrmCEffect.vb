@@ -156,6 +156,7 @@ Public Class FrmCEffect
 
             G.DrawImage(bmap, rect, 0, 0, Form1.Pic1.Image.Width, Form1.Pic1.Image.Height, _
             GraphicsUnit.Pixel, attributes)
+            G.Dispose()
 
         Catch ex As Exception
             MDIParent1.Status1.Text = "Error: " & ex.Message
@@ -195,6 +196,7 @@ Public Class FrmCEffect
 
             G.DrawImage(bmap, rect, 0, 0, Form1.Pic1.Image.Width, Form1.Pic1.Image.Height, _
             GraphicsUnit.Pixel, attributes)
+            G.Dispose()
 
         Catch ex As Exception
             MDIParent1.Status1.Text = "Error: " & ex.Message

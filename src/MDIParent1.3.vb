@@ -554,6 +554,8 @@ Partial Public Class MDIParent1
         dashPen.DashStyle = Drawing2D.DashStyle.Dash
         dashPen.Color = Color.Silver
         ' Drawn directly on the control, so the outline is lost at the next repaint.
-        Form1.Pic1.CreateGraphics.DrawRectangle(dashPen, rr)
+        Using screen As Graphics = Form1.Pic1.CreateGraphics
+            screen.DrawRectangle(dashPen, rr)
+        End Using
     End Sub
 End Class

@@ -85,7 +85,9 @@ Public Class frmCrop
             pn.DashStyle = Drawing2D.DashStyle.Dash
 
             'Draw our rectangle
-            Form1.Pic1.CreateGraphics().DrawRectangle(pn, rect)
+            Using screen As Graphics = Form1.Pic1.CreateGraphics()
+                screen.DrawRectangle(pn, rect)
+            End Using
 
         End Using
 
