@@ -3,6 +3,7 @@ Public Class FrmNew
     Private Sub ButOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButOK.Click
         MDIParent1.Enabled = True
         Dim w, h As Integer
+        Dim picture As Bitmap
 
         Try
             ' CInt throws on non-numeric or out-of-range text, and Bitmap on a size no picture can
@@ -10,7 +11,7 @@ Public Class FrmNew
             ' as they were.
             w = CInt(Me.TextW.Text)
             h = CInt(Me.TextH.Text)
-            Call New Bitmap(w, h).Dispose()
+            picture = New Bitmap(w, h)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
             Exit Sub
@@ -24,10 +25,10 @@ Public Class FrmNew
 
         If RadioTrans.Checked Then
             ' A new Bitmap starts fully transparent, so nothing is cleared here.
-            Form1.Pic1.Image = New Bitmap(w, h)
+            Form1.Pic1.Image = picture
             G = Graphics.FromImage(Form1.Pic1.Image)
         Else
-            Form1.Pic1.Image = New Bitmap(w, h)
+            Form1.Pic1.Image = picture
             G = Graphics.FromImage(Form1.Pic1.Image)
             G.Clear(Color.White)
             Form1.Pic1.BackgroundImage = Nothing
