@@ -486,7 +486,6 @@ Public Class Form1
         If Regular = True Then
             G.DrawString(MDIParent1.ToolStripTextBox1.Text, myFont, myBrush, mtxt.X, mtxt.Y)
         ElseIf Reflect = True Then
-            Dim sz As SizeF = G.MeasureString(MDIParent1.ToolStripTextBox1.Text, myFont)
             G.TranslateTransform(mtxt.X, mtxt.Y)
 
             Dim ascent As Integer = myFont.FontFamily.GetCellAscent(myFont.Style)
@@ -510,7 +509,6 @@ Public Class Form1
             'draw the text
             G.DrawString(MDIParent1.ToolStripTextBox1.Text, myFont, myBrush, 0, 0)
         ElseIf Shadow = True Then
-            Dim sz As SizeF = G.MeasureString(MDIParent1.ToolStripTextBox1.Text, myFont)
 
             ' The shadow is offset by the size box value on both axes and drawn first, so the text
             ' covers it.

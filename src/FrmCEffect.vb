@@ -39,7 +39,6 @@ Public Class FrmCEffect
         ' already been cleared.
         Try
 
-            Dim originalBitmap As Bitmap = New Bitmap(Form1.Pic1.Image)
             Dim attributes As ImageAttributes = New ImageAttributes
             Dim rect As Rectangle = New Rectangle(0, 0, Form1.Pic1.Image.Width, _
                 Form1.Pic1.Image.Height)
@@ -78,7 +77,6 @@ Public Class FrmCEffect
 
         Try
 
-            Dim originalBitmap As Bitmap = New Bitmap(Form1.Pic1.Image)
             Dim attributes As ImageAttributes = New ImageAttributes
             Dim rect As Rectangle = New Rectangle(0, 0, Form1.Pic1.Image.Width, _
                 Form1.Pic1.Image.Height)
@@ -140,7 +138,6 @@ Public Class FrmCEffect
 
         Try
 
-            Dim originalBitmap As Bitmap = New Bitmap(Form1.Pic1.Image)
             Dim attributes As ImageAttributes = New ImageAttributes
             Dim rect As Rectangle = New Rectangle(0, 0, Form1.Pic1.Image.Width, _
                 Form1.Pic1.Image.Height)
@@ -186,7 +183,6 @@ Public Class FrmCEffect
 
         Try
 
-            Dim originalBitmap As Bitmap = New Bitmap(Form1.Pic1.Image)
             Dim attributes As ImageAttributes = New ImageAttributes
             Dim rect As Rectangle = New Rectangle(0, 0, Form1.Pic1.Image.Width, _
                 Form1.Pic1.Image.Height)

@@ -4,7 +4,7 @@ Partial Public Class MDIParent1
 
     Private Sub SmoothToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SmoothToolStripMenuItem.Click
         ' Xr and Xg set the border margin for the 3x3 window.
-        Dim Xr As Integer, Xg As Integer, Xb As Integer, Yr As Integer, X As Integer, Y As Integer
+        Dim Xr As Integer, Xg As Integer, X As Integer, Y As Integer
         Dim R1 As Integer, G1 As Integer, B1 As Integer
 
         Status1.Text = "Processing"
@@ -12,7 +12,7 @@ Partial Public Class MDIParent1
         ' Pic1 is switched to the bitmap being written, so the periodic Refresh calls show the
         ' filter spreading down the image.
         bmap = New Bitmap(Form1.Pic1.Image)
-        Form1.Pic1.Image = CType(bmap, System.Drawing.Bitmap)
+        Form1.Pic1.Image = bmap
 
         Dim ScanLine As System.Drawing.Bitmap
         ' Pixels are read from this untouched copy while results go to bmap, so each average uses
@@ -55,7 +55,7 @@ Partial Public Class MDIParent1
                         Form1.Pic1.Refresh()
                         ' The bar is updated only on every tenth row and capped at 100, for
                         ' example Y = 250 in a 502-pixel-high image gives 100*250/500 = 50.
-                        ProgressBar1.Value = CInt(Math.Min(Int(CDbl(100 * Y) / (Form1.Pic1.Image.Height - 2)), 100))
+                        ProgressBar1.Value = CInt(Math.Min(Int(100 * Y / (Form1.Pic1.Image.Height - 2)), 100))
                     End If
 
                 Next Y
@@ -71,11 +71,11 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub DiffuseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiffuseToolStripMenuItem.Click
-        Dim X As Integer, Y As Integer, Xr As Integer, Xg As Integer, Xb As Integer, R2 As Integer, G2 As Integer, B2 As Integer
+        Dim X As Integer, Y As Integer, Xr As Integer, Xg As Integer, R2 As Integer, G2 As Integer, B2 As Integer
         Status1.Text = "Processing"
 
         bmap = New Bitmap(Form1.Pic1.Image)
-        Form1.Pic1.Image = CType(bmap, System.Drawing.Bitmap)
+        Form1.Pic1.Image = bmap
 
         Dim ScanLine As System.Drawing.Bitmap
         ScanLine = New System.Drawing.Bitmap(Form1.Pic1.Image)
@@ -101,7 +101,7 @@ Partial Public Class MDIParent1
                     If Y Mod 10 = 0 Then
                         Form1.Pic1.Invalidate()
                         Form1.Pic1.Refresh()
-                        ProgressBar1.Value = CInt(Math.Min(Int(CDbl(100 * Y) / (Form1.Pic1.Image.Height - 2)), 100))
+                        ProgressBar1.Value = CInt(Math.Min(Int(100 * Y / (Form1.Pic1.Image.Height - 2)), 100))
                     End If
 
                 Next Y
@@ -121,7 +121,7 @@ Partial Public Class MDIParent1
         Status1.Text = "Processing"
 
         bmap = New Bitmap(Form1.Pic1.Image)
-        Form1.Pic1.Image = CType(bmap, Bitmap)
+        Form1.Pic1.Image = bmap
 
         Dim ScanLine As System.Drawing.Bitmap
         ScanLine = New Bitmap(Form1.Pic1.Image)
@@ -141,7 +141,7 @@ Partial Public Class MDIParent1
                     If Y Mod 10 = 0 Then
                         Form1.Pic1.Invalidate()
                         Form1.Pic1.Refresh()
-                        ProgressBar1.Value = CInt(Math.Min(Int(CDbl(100 * Y) / (Form1.Pic1.Image.Height - 2)), 100))
+                        ProgressBar1.Value = CInt(Math.Min(Int(100 * Y / (Form1.Pic1.Image.Height - 2)), 100))
                     End If
 
                 Next Y
@@ -160,7 +160,7 @@ Partial Public Class MDIParent1
         Status1.Text = "Processing"
 
         bmap = New Bitmap(Form1.Pic1.Image)
-        Form1.Pic1.Image = CType(bmap, Bitmap)
+        Form1.Pic1.Image = bmap
 
         Dim ScanLine As System.Drawing.Bitmap
         ScanLine = New Bitmap(Form1.Pic1.Image)
@@ -179,7 +179,7 @@ Partial Public Class MDIParent1
                     If Y Mod 10 = 0 Then
                         Form1.Pic1.Invalidate()
                         Form1.Pic1.Refresh()
-                        ProgressBar1.Value = CInt(Math.Min(Int(CDbl(100 * Y) / (Form1.Pic1.Image.Height - 2)), 100))
+                        ProgressBar1.Value = CInt(Math.Min(Int(100 * Y / (Form1.Pic1.Image.Height - 2)), 100))
                     End If
 
                 Next Y
