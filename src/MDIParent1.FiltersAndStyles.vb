@@ -3,9 +3,9 @@ Partial Public Class MDIParent1
     Inherits System.Windows.Forms.Form
 
     Private Sub SmoothToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SmoothToolStripMenuItem.Click
-        ' Xr and Xg set the border margin for the 3x3 window.
-        Dim Xr As Integer, Xg As Integer, X As Integer, Y As Integer
-        Dim R1 As Integer, G1 As Integer, B1 As Integer
+        ' marginY and marginX set the border margin for the 3x3 window.
+        Dim marginY As Integer, marginX As Integer, X As Integer, Y As Integer
+        Dim r As Integer, g As Integer, b As Integer
 
         Status1.Text = "Processing"
 
@@ -14,41 +14,41 @@ Partial Public Class MDIParent1
         bmap = New Bitmap(Form1.Pic1.Image)
         Form1.Pic1.Image = bmap
 
-        Dim ScanLine As System.Drawing.Bitmap
+        Dim original As System.Drawing.Bitmap
         ' Pixels are read from this untouched copy while results go to bmap, so each average uses
         ' original neighbours rather than values this pass already smoothed.
-        ScanLine = New System.Drawing.Bitmap(Form1.Pic1.Image)
+        original = New System.Drawing.Bitmap(Form1.Pic1.Image)
 
-        Xr = 1
-        Xg = 1
+        marginY = 1
+        marginX = 1
         ProgressBar1.Visible = True
         Try
-            With ScanLine
-                ' With Xr and Xg at 1 the loops run from y1+2 to y2-2 and x1+2 to x2-2, so every
-                ' X-1, X+1, Y-1 and Y+1 stays within x1+1..x2-1 and y1+1..y2-1, inside the bitmap
-                ' when x2 and y2 equal its width and height.
-                For Y = y1 + Xr + 1 To y2 - Xr - 1
-                    For X = x1 + Xg + 1 To x2 - Xg - 1
+            With original
+                ' With marginY and marginX at 1 the loops run from y1+2 to y2-2 and x1+2 to x2-2, so
+                ' every X-1, X+1, Y-1 and Y+1 stays within x1+1..x2-1 and y1+1..y2-1, inside the
+                ' bitmap when x2 and y2 equal its width and height.
+                For Y = y1 + marginY + 1 To y2 - marginY - 1
+                    For X = x1 + marginX + 1 To x2 - marginX - 1
                         ' The sum is divided as a Double and CInt rounds it, for example nine red
                         ' values summing to 1150 give 127.78, stored as 128.
-                        R1 = CInt((CInt(.GetPixel(X - 1, Y - 1).R) + CInt(.GetPixel(X - 1, Y).R) + CInt(.GetPixel(X - 1, Y + 1).R) _
+                        r = CInt((CInt(.GetPixel(X - 1, Y - 1).R) + CInt(.GetPixel(X - 1, Y).R) + CInt(.GetPixel(X - 1, Y + 1).R) _
                           + CInt(.GetPixel(X, Y - 1).R) + CInt(.GetPixel(X, Y).R) + CInt(.GetPixel(X, Y + 1).R) _
                           + CInt(.GetPixel(X + 1, Y - 1).R) + CInt(.GetPixel(X + 1, Y).R) + CInt(.GetPixel(X + 1, Y + 1).R)) / 9)
 
-                        G1 = CInt((CInt(.GetPixel(X - 1, Y - 1).G) + CInt(.GetPixel(X - 1, Y).G) + CInt(.GetPixel(X - 1, Y + 1).G) _
+                        g = CInt((CInt(.GetPixel(X - 1, Y - 1).G) + CInt(.GetPixel(X - 1, Y).G) + CInt(.GetPixel(X - 1, Y + 1).G) _
                            + CInt(.GetPixel(X, Y - 1).G) + CInt(.GetPixel(X, Y).G) + CInt(.GetPixel(X, Y + 1).G) _
                           + CInt(.GetPixel(X + 1, Y - 1).G) + CInt(.GetPixel(X + 1, Y).G) + CInt(.GetPixel(X + 1, Y + 1).G)) / 9)
 
-                        B1 = CInt((CInt(.GetPixel(X - 1, Y - 1).B) + CInt(.GetPixel(X - 1, Y).B) + CInt(.GetPixel(X - 1, Y + 1).B) _
+                        b = CInt((CInt(.GetPixel(X - 1, Y - 1).B) + CInt(.GetPixel(X - 1, Y).B) + CInt(.GetPixel(X - 1, Y + 1).B) _
                            + CInt(.GetPixel(X, Y - 1).B) + CInt(.GetPixel(X, Y).B) + CInt(.GetPixel(X, Y + 1).B) _
                           + CInt(.GetPixel(X + 1, Y - 1).B) + CInt(.GetPixel(X + 1, Y).B) + CInt(.GetPixel(X + 1, Y + 1).B)) / 9)
 
                         ' Keeps each channel in 0..255, the range Color.FromArgb accepts.
-                        R1 = Math.Min(Math.Max(R1, 0), 255)
-                        G1 = Math.Min(Math.Max(G1, 0), 255)
-                        B1 = Math.Min(Math.Max(B1, 0), 255)
+                        r = Math.Min(Math.Max(r, 0), 255)
+                        g = Math.Min(Math.Max(g, 0), 255)
+                        b = Math.Min(Math.Max(b, 0), 255)
 
-                        bmap.SetPixel(X, Y, Color.FromArgb(R1, G1, B1))
+                        bmap.SetPixel(X, Y, Color.FromArgb(r, g, b))
                     Next X
                     If Y Mod 10 = 0 Then
                         Form1.Pic1.Invalidate()
@@ -71,32 +71,32 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub DiffuseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiffuseToolStripMenuItem.Click
-        Dim X As Integer, Y As Integer, Xr As Integer, Xg As Integer, R2 As Integer, G2 As Integer, B2 As Integer
+        Dim X As Integer, Y As Integer, dx As Integer, dy As Integer, r As Integer, g As Integer, b As Integer
         Status1.Text = "Processing"
 
         bmap = New Bitmap(Form1.Pic1.Image)
         Form1.Pic1.Image = bmap
 
-        Dim ScanLine As System.Drawing.Bitmap
-        ScanLine = New System.Drawing.Bitmap(Form1.Pic1.Image)
+        Dim original As System.Drawing.Bitmap
+        original = New System.Drawing.Bitmap(Form1.Pic1.Image)
 
         ProgressBar1.Visible = True
         Try
-            With ScanLine
-                ' Starting and stopping three pixels in from the range keeps X+Xr and Y+Xg between
+            With original
+                ' Starting and stopping three pixels in from the range keeps X+dx and Y+dy between
                 ' x1+1 and x2-1 and between y1+1 and y2-1 for any offset of -2..2.
                 For Y = y1 + 3 To y2 - 3
                     For X = x1 + 3 To x2 - 3
                         ' Rnd()*4-2 lies in -2 up to just under 2 and CInt rounds it, so each
                         ' offset is -2..2, for example Rnd 0.9 gives 1.6, rounded to 2.
-                        Xr = CInt(Rnd() * 4 - 2)
-                        Xg = CInt(Rnd() * 4 - 2)
+                        dx = CInt(Rnd() * 4 - 2)
+                        dy = CInt(Rnd() * 4 - 2)
                         ' The displaced pixel is taken from the unmodified copy, so one pixel's
                         ' move never feeds into the next.
-                        R2 = .GetPixel(X + Xr, Y + Xg).R
-                        G2 = .GetPixel(X + Xr, Y + Xg).G
-                        B2 = .GetPixel(X + Xr, Y + Xg).B
-                        bmap.SetPixel(X, Y, Color.FromArgb(R2, G2, B2))
+                        r = .GetPixel(X + dx, Y + dy).R
+                        g = .GetPixel(X + dx, Y + dy).G
+                        b = .GetPixel(X + dx, Y + dy).B
+                        bmap.SetPixel(X, Y, Color.FromArgb(r, g, b))
                     Next X
                     If Y Mod 10 = 0 Then
                         Form1.Pic1.Invalidate()
@@ -117,25 +117,25 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub GrayScaleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GrayScaleToolStripMenuItem.Click
-        Dim X As Integer, Y As Integer, R3 As Integer, G3 As Integer, B3 As Integer, Avg As Integer
+        Dim X As Integer, Y As Integer, r As Integer, g As Integer, b As Integer, Avg As Integer
         Status1.Text = "Processing"
 
         bmap = New Bitmap(Form1.Pic1.Image)
         Form1.Pic1.Image = bmap
 
-        Dim ScanLine As System.Drawing.Bitmap
-        ScanLine = New Bitmap(Form1.Pic1.Image)
+        Dim original As System.Drawing.Bitmap
+        original = New Bitmap(Form1.Pic1.Image)
         ProgressBar1.Visible = True
         Try
-            With ScanLine
+            With original
                 For Y = y1 To y2 - 1
                     For X = x1 To x2 - 1
-                        R3 = .GetPixel(X, Y).R
-                        G3 = .GetPixel(X, Y).G
-                        B3 = .GetPixel(X, Y).B
+                        r = .GetPixel(X, Y).R
+                        g = .GetPixel(X, Y).G
+                        b = .GetPixel(X, Y).B
                         ' Plain channel mean, rounded by CInt, for example (200 + 100 + 51) / 3 =
                         ' 117.
-                        Avg = CInt((R3 + G3 + B3) / 3)
+                        Avg = CInt((r + g + b) / 3)
                         bmap.SetPixel(X, Y, Color.FromArgb(Avg, Avg, Avg))
                     Next X
                     If Y Mod 10 = 0 Then
@@ -156,25 +156,25 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub NegativeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NegativeToolStripMenuItem.Click
-        Dim X As Integer, Y As Integer, R4 As Integer, G4 As Integer, B4 As Integer
+        Dim X As Integer, Y As Integer, r As Integer, g As Integer, b As Integer
         Status1.Text = "Processing"
 
         bmap = New Bitmap(Form1.Pic1.Image)
         Form1.Pic1.Image = bmap
 
-        Dim ScanLine As System.Drawing.Bitmap
-        ScanLine = New Bitmap(Form1.Pic1.Image)
+        Dim original As System.Drawing.Bitmap
+        original = New Bitmap(Form1.Pic1.Image)
         ProgressBar1.Visible = True
         Try
-            With ScanLine
+            With original
                 For Y = y1 To y2 - 1
                     For X = x1 To x2 - 1
                         ' Each channel is inverted within 0..255, for example (10, 200, 255)
                         ' becomes (245, 55, 0).
-                        R4 = 255 - .GetPixel(X, Y).R
-                        G4 = 255 - .GetPixel(X, Y).G
-                        B4 = 255 - .GetPixel(X, Y).B
-                        bmap.SetPixel(X, Y, Color.FromArgb(R4, G4, B4))
+                        r = 255 - .GetPixel(X, Y).R
+                        g = 255 - .GetPixel(X, Y).G
+                        b = 255 - .GetPixel(X, Y).B
+                        bmap.SetPixel(X, Y, Color.FromArgb(r, g, b))
                     Next X
                     If Y Mod 10 = 0 Then
                         Form1.Pic1.Invalidate()

@@ -450,7 +450,7 @@ Partial Public Class MDIParent1
         Dim r As Integer, g As Integer, b As Integer
         ' Pixels are read from this separate copy and written to bmap, so a pixel already
         ' sharpened never feeds into the next one.
-        Dim cod As New Bitmap(Form1.Pic1.Image)
+        Dim original As New Bitmap(Form1.Pic1.Image)
         Dim sr As Integer = 1 'row distance 
         Dim Scl As Integer = 1 ' colamn distance
 
@@ -465,9 +465,9 @@ Partial Public Class MDIParent1
                     ' stays a Byte in VB and throws an overflow when the neighbour is brighter.
                     ' Each channel becomes c + k*(c - n), with n the upper-left neighbour and k = 0.5
                     ' for all three, so grey stays grey. For c = 100 and n = 80 each gives 110.
-                    r = CInt(cod.GetPixel(x, y).R + 0.5 * (CInt(cod.GetPixel(x, y).R) - (cod.GetPixel(x - sr, y - Scl).R)))
-                    g = CInt(cod.GetPixel(x, y).G + 0.5 * (CInt(cod.GetPixel(x, y).G) - (cod.GetPixel(x - sr, y - Scl).G)))
-                    b = CInt(cod.GetPixel(x, y).B + 0.5 * (CInt(cod.GetPixel(x, y).B) - (cod.GetPixel(x - sr, y - Scl).B)))
+                    r = CInt(original.GetPixel(x, y).R + 0.5 * (CInt(original.GetPixel(x, y).R) - (original.GetPixel(x - sr, y - Scl).R)))
+                    g = CInt(original.GetPixel(x, y).G + 0.5 * (CInt(original.GetPixel(x, y).G) - (original.GetPixel(x - sr, y - Scl).G)))
+                    b = CInt(original.GetPixel(x, y).B + 0.5 * (CInt(original.GetPixel(x, y).B) - (original.GetPixel(x - sr, y - Scl).B)))
                     ' Clamp to 0..255 before Color.FromArgb, which throws outside that range. For
                     ' c = 250 and n = 100, red gives 325, which becomes 255.
                     r = Math.Min(Math.Max(r, 0), 255)
