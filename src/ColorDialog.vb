@@ -439,12 +439,12 @@ Public Class ColorDialog
     ''' Shared path for every swatch. It replaces the background brush, updates the colour indicator
     ''' in the main window with the same colour so the two agree, and then dismisses the palette.
     ''' </summary>
-    Sub changeBackColor(ByVal myColor As Color)
+    Sub changeBackColor(ByVal mColor As Color)
         'the following sets the background brush of the view screen and
         'the color of the mybackColor colorbox on the child form to the
         'desired selection
-        myBackBrush = New SolidBrush(myColor)
-        MDIParent1.myBackColor.BackColor = myColor
+        myBackBrush = New SolidBrush(mColor)
+        MDIParent1.myBackColor.BackColor = mColor
         ' Hide keeps the form alive, so the caller can show it again without building a new
         ' instance.
         Me.Hide()

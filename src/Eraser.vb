@@ -1,6 +1,6 @@
 Public Class Eraser
 
-    Private Sub OK_Button_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 
         If RadioTransparent.Checked = True Then
             ' A fully transparent colour shows nothing, so the swatch displays an image instead.

@@ -98,8 +98,8 @@ Public Class Form1
         MDIParent1.EditMenu.Enabled = True
         MDIParent1.FilterMenu.Enabled = True
         bmap = New Bitmap(Pic1.Image)
-        OrginalImgWidth = Pic1.Image.Width
-        OrginalImgHeight = Pic1.Image.Height
+        OriginalImgWidth = Pic1.Image.Width
+        OriginalImgHeight = Pic1.Image.Height
         ' Records the starting image as the first history entry.
         AddtoHistory("New")
 
@@ -403,16 +403,16 @@ Public Class Form1
                                 G.FillEllipse(lgb, rect)
                             End Using
                         Case "Vertical"
-                            Using lgb2 As New Drawing2D.LinearGradientBrush(rect, myColor, MDIParent1.myBackColor.BackColor, Drawing2D.LinearGradientMode.Vertical)
-                                G.FillEllipse(lgb2, rect)
+                            Using lgb As New Drawing2D.LinearGradientBrush(rect, myColor, MDIParent1.myBackColor.BackColor, Drawing2D.LinearGradientMode.Vertical)
+                                G.FillEllipse(lgb, rect)
                             End Using
                         Case "FDiagonal"
-                            Using lgb3 As New Drawing2D.LinearGradientBrush(rect, myColor, MDIParent1.myBackColor.BackColor, Drawing2D.LinearGradientMode.ForwardDiagonal)
-                                G.FillEllipse(lgb3, rect)
+                            Using lgb As New Drawing2D.LinearGradientBrush(rect, myColor, MDIParent1.myBackColor.BackColor, Drawing2D.LinearGradientMode.ForwardDiagonal)
+                                G.FillEllipse(lgb, rect)
                             End Using
                         Case "BDiagonal"
-                            Using lgb4 As New Drawing2D.LinearGradientBrush(rect, myColor, MDIParent1.myBackColor.BackColor, Drawing2D.LinearGradientMode.BackwardDiagonal)
-                                G.FillEllipse(lgb4, rect)
+                            Using lgb As New Drawing2D.LinearGradientBrush(rect, myColor, MDIParent1.myBackColor.BackColor, Drawing2D.LinearGradientMode.BackwardDiagonal)
+                                G.FillEllipse(lgb, rect)
                             End Using
                         Case "Texture"
                     End Select
@@ -433,16 +433,16 @@ Public Class Form1
                                 G.FillRectangle(lgb, rect)
                             End Using
                         Case "Vertical"
-                            Using lgb2 As New Drawing2D.LinearGradientBrush(rect, myColor, MDIParent1.myBackColor.BackColor, Drawing2D.LinearGradientMode.Vertical)
-                                G.FillRectangle(lgb2, rect)
+                            Using lgb As New Drawing2D.LinearGradientBrush(rect, myColor, MDIParent1.myBackColor.BackColor, Drawing2D.LinearGradientMode.Vertical)
+                                G.FillRectangle(lgb, rect)
                             End Using
                         Case "FDiagonal"
-                            Using lgb3 As New Drawing2D.LinearGradientBrush(rect, myColor, MDIParent1.myBackColor.BackColor, Drawing2D.LinearGradientMode.ForwardDiagonal)
-                                G.FillRectangle(lgb3, rect)
+                            Using lgb As New Drawing2D.LinearGradientBrush(rect, myColor, MDIParent1.myBackColor.BackColor, Drawing2D.LinearGradientMode.ForwardDiagonal)
+                                G.FillRectangle(lgb, rect)
                             End Using
                         Case "BDiagonal"
-                            Using lgb4 As New Drawing2D.LinearGradientBrush(rect, myColor, MDIParent1.myBackColor.BackColor, Drawing2D.LinearGradientMode.BackwardDiagonal)
-                                G.FillRectangle(lgb4, rect)
+                            Using lgb As New Drawing2D.LinearGradientBrush(rect, myColor, MDIParent1.myBackColor.BackColor, Drawing2D.LinearGradientMode.BackwardDiagonal)
+                                G.FillRectangle(lgb, rect)
                             End Using
                         Case "Texture"
                     End Select
@@ -494,7 +494,7 @@ Public Class Form1
             ' gives the ascent in pixels, for example 24 × 1500 / 2000 = 18.
             Dim height As Single = myFont.GetHeight(G)
             'calculate the ascent of this font
-            Dim ReflectTextHight As Single = height * ascent / spacing
+            Dim ReflectTextHeight As Single = height * ascent / spacing
 
             ' The flip is undone by Restore, but the translation to mtxt made before Save stays,
             ' so the upright text drawn at 0, 0 lands on mtxt. With y mirrored, drawing at minus
@@ -504,7 +504,7 @@ Public Class Form1
             'flip the text
             G.ScaleTransform(1, -1)
             'draw the reflection
-            G.DrawString(MDIParent1.ToolStripTextBox1.Text, myFont, myBackBrush, 0, -ReflectTextHight * 2)
+            G.DrawString(MDIParent1.ToolStripTextBox1.Text, myFont, myBackBrush, 0, -ReflectTextHeight * 2)
             G.Restore(gs)
             'draw the text
             G.DrawString(MDIParent1.ToolStripTextBox1.Text, myFont, myBrush, 0, 0)

@@ -26,7 +26,7 @@ Public Class FrmCEffect
         ' The slider's -100..100 range becomes -1.0..1.0.
         Dim adjustBrightness As Double = BrightnessBar.Value / 100
 
-        Dim imageBri As ColorMatrix = New ColorMatrix(New Single()() _
+        Dim matrix As ColorMatrix = New ColorMatrix(New Single()() _
         { _
             New Single() {1, 0, 0, 0, 0}, _
             New Single() {0, 1, 0, 0, 0}, _
@@ -43,7 +43,7 @@ Public Class FrmCEffect
             Dim rect As Rectangle = New Rectangle(0, 0, Form1.Pic1.Image.Width, _
                 Form1.Pic1.Image.Height)
 
-            attributes.SetColorMatrix(imageBri)
+            attributes.SetColorMatrix(matrix)
 
             G.DrawImage(bmap, rect, 0, 0, Form1.Pic1.Image.Width, Form1.Pic1.Image.Height, _
             GraphicsUnit.Pixel, attributes)
@@ -66,7 +66,7 @@ Public Class FrmCEffect
         Dim adjustedContrast As Double = (ContrastBar.Value + 20) / 20
         Dim addF As Double = 0.5 * (1.0 - adjustedContrast)
 
-        Dim imagecont As ColorMatrix = New ColorMatrix(New Single()() _
+        Dim matrix As ColorMatrix = New ColorMatrix(New Single()() _
         { _
             New Single() {adjustedContrast, 0, 0, 0, 0}, _
             New Single() {0, adjustedContrast, 0, 0, 0}, _
@@ -81,7 +81,7 @@ Public Class FrmCEffect
             Dim rect As Rectangle = New Rectangle(0, 0, Form1.Pic1.Image.Width, _
                 Form1.Pic1.Image.Height)
 
-            attributes.SetColorMatrix(imagecont)
+            attributes.SetColorMatrix(matrix)
 
             G.DrawImage(bmap, rect, 0, 0, Form1.Pic1.Image.Width, Form1.Pic1.Image.Height, _
             GraphicsUnit.Pixel, attributes)
@@ -127,7 +127,7 @@ Public Class FrmCEffect
 
         ' CheckState converts to 1 when checked and 0 when unchecked, so each channel is kept
         ' whole or dropped.
-        Dim RGB As ColorMatrix = New ColorMatrix(New Single()() _
+        Dim matrix As ColorMatrix = New ColorMatrix(New Single()() _
         { _
             New Single() {CInt(ChkRed.CheckState), 0, 0, 0, 0}, _
             New Single() {0, CInt(ChkGreen.CheckState), 0, 0, 0}, _
@@ -143,7 +143,7 @@ Public Class FrmCEffect
                 Form1.Pic1.Image.Height)
             Dim G As Graphics = Graphics.FromImage(Form1.Pic1.Image)
 
-            attributes.SetColorMatrix(RGB)
+            attributes.SetColorMatrix(matrix)
 
             ' Zeroing the sliders raises ValueChanged on any slider that was not already 0, which
             ' runs colorBalance with zero offsets. It comes first, so the channels drawn below stay.

@@ -1,19 +1,19 @@
 Public Class FrmColor
 
     Private Sub AlphaBar_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles AlphaBar.Scroll
-        refrashColor()
+        refreshColor()
     End Sub
 
     Private Sub RedBar_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles RedBar.Scroll
-        refrashColor()
+        refreshColor()
     End Sub
 
     Private Sub GreenBar_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles GreenBar.Scroll
-        refrashColor()
+        refreshColor()
     End Sub
 
     Private Sub BlueBar_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles BlueBar.Scroll
-        refrashColor()
+        refreshColor()
     End Sub
 
     ''' <summary>
@@ -22,7 +22,7 @@ Public Class FrmColor
     ''' the bars, and a TrackBar raises ValueChanged only on a real change, so the round trip stops
     ''' after one pass.
     ''' </summary>
-    Sub refrashColor()
+    Sub refreshColor()
         myColor = Color.FromArgb(AlphaBar.Value, RedBar.Value, GreenBar.Value, BlueBar.Value)
 
         TxtAlpha.Text = AlphaBar.Value
@@ -62,7 +62,7 @@ Public Class FrmColor
         ' The dialog starts on the current colour, so cancelling leaves everything as it was.
         ColorDialog1.Color = ColorBox.BackColor
         If ColorDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            ' Each bar assignment that changes a value runs refrashColor, so the intermediate
+            ' Each bar assignment that changes a value runs refreshColor, so the intermediate
             ' mixes briefly pass through ColorBox and the brush. The dialog has no alpha control,
             ' so its A normally replaces any transparency set on the slider.
             AlphaBar.Value = ColorDialog1.Color.A
@@ -361,7 +361,7 @@ Public Class FrmColor
 
     ''' <summary>
     ''' Shared by the swatches. Alpha stays as the slider has it. Each bar that changes goes through
-    ''' refrashColor and the BackColorChanged handler, which replace myBrush and the foreground
+    ''' refreshColor and the BackColorChanged handler, which replace myBrush and the foreground
     ''' colour with one built from the slider alpha. myBrush keeps mColor as given only when none of
     ''' R, G or B changes.
     ''' </summary>
@@ -380,23 +380,23 @@ Public Class FrmColor
 
     ''' <summary>
     ''' ValueChanged covers changes made in code, such as swatches, the dialog and BackColorChanged,
-    ''' as well as user moves. A user move also raises Scroll, so refrashColor runs twice with the
+    ''' as well as user moves. A user move also raises Scroll, so refreshColor runs twice with the
     ''' same values and the second call changes nothing.
     ''' </summary>
     Private Sub AlphaBar_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlphaBar.ValueChanged
-        refrashColor()
+        refreshColor()
     End Sub
 
     Private Sub RedBar_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RedBar.ValueChanged
-        refrashColor()
+        refreshColor()
     End Sub
 
     Private Sub GreenBar_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GreenBar.ValueChanged
-        refrashColor()
+        refreshColor()
     End Sub
 
     Private Sub BlueBar_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BlueBar.ValueChanged
-        refrashColor()
+        refreshColor()
     End Sub
 
     Private Sub CopyColorMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyColorMenuItem.Click

@@ -6,11 +6,11 @@ Partial Class MDIParent1
     Friend WithEvents FlipVerticalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ZoomToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NormalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ColorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MakeTransToolSMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MakeTransToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TransToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SelectedToolButton As System.Windows.Forms.ToolStripDropDownButton
     Friend WithEvents FillToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -32,7 +32,7 @@ Partial Class MDIParent1
         Me.ImageMenu = New System.Windows.Forms.ToolStripMenuItem
         Me.ResizeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ColorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.MakeTransToolSMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.MakeTransToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.RotateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.RotateLeftToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.RotateRightToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -41,7 +41,7 @@ Partial Class MDIParent1
         Me.CropToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ZoomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.InToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.OuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.OutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.NormalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FilterMenu = New System.Windows.Forms.ToolStripMenuItem
         Me.SharpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -299,16 +299,16 @@ Partial Class MDIParent1
         '
         'ColorToolStripMenuItem
         '
-        Me.ColorToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MakeTransToolSMenuItem})
+        Me.ColorToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MakeTransToolStripMenuItem})
         Me.ColorToolStripMenuItem.Name = "ColorToolStripMenuItem"
         Me.ColorToolStripMenuItem.Size = New System.Drawing.Size(125, 22)
         Me.ColorToolStripMenuItem.Text = "Color"
         '
-        'MakeTransToolSMenuItem
+        'MakeTransToolStripMenuItem
         '
-        Me.MakeTransToolSMenuItem.Name = "MakeTransToolSMenuItem"
-        Me.MakeTransToolSMenuItem.Size = New System.Drawing.Size(161, 22)
-        Me.MakeTransToolSMenuItem.Text = "Make Transpatent"
+        Me.MakeTransToolStripMenuItem.Name = "MakeTransToolStripMenuItem"
+        Me.MakeTransToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
+        Me.MakeTransToolStripMenuItem.Text = "Make Transpatent"
         '
         'RotateToolStripMenuItem
         '
@@ -355,7 +355,7 @@ Partial Class MDIParent1
         '
         'ZoomToolStripMenuItem
         '
-        Me.ZoomToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InToolStripMenuItem, Me.OuToolStripMenuItem, Me.NormalToolStripMenuItem})
+        Me.ZoomToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InToolStripMenuItem, Me.OutToolStripMenuItem, Me.NormalToolStripMenuItem})
         Me.ZoomToolStripMenuItem.Image = My.Resources.Resources.zoom
         Me.ZoomToolStripMenuItem.Name = "ZoomToolStripMenuItem"
         Me.ZoomToolStripMenuItem.Size = New System.Drawing.Size(125, 22)
@@ -368,12 +368,12 @@ Partial Class MDIParent1
         Me.InToolStripMenuItem.Size = New System.Drawing.Size(107, 22)
         Me.InToolStripMenuItem.Text = "In"
         '
-        'OuToolStripMenuItem
+        'OutToolStripMenuItem
         '
-        Me.OuToolStripMenuItem.Image = CType(resources.GetObject("OuToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.OuToolStripMenuItem.Name = "OuToolStripMenuItem"
-        Me.OuToolStripMenuItem.Size = New System.Drawing.Size(107, 22)
-        Me.OuToolStripMenuItem.Text = "Out"
+        Me.OutToolStripMenuItem.Image = CType(resources.GetObject("OutToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.OutToolStripMenuItem.Name = "OutToolStripMenuItem"
+        Me.OutToolStripMenuItem.Size = New System.Drawing.Size(107, 22)
+        Me.OutToolStripMenuItem.Text = "Out"
         '
         'NormalToolStripMenuItem
         '

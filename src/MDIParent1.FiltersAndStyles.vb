@@ -344,7 +344,7 @@ Partial Public Class MDIParent1
         ZoomP()
     End Sub
 
-    Private Sub OuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OuToolStripMenuItem.Click
+    Private Sub OutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutToolStripMenuItem.Click
         ZoomN()
     End Sub
 
@@ -393,7 +393,7 @@ Partial Public Class MDIParent1
         End If
     End Sub
 
-    Private Sub MakeTransToolSMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MakeTransToolSMenuItem.Click
+    Private Sub MakeTransToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MakeTransToolStripMenuItem.Click
         MakeTransparent()
     End Sub
 
@@ -489,15 +489,15 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub TextureToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextureToolStripMenuItem.Click
-        If TextrueOpenFileDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+        If TextureOpenFileDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             unCheckedOthers()
             Me.TextureToolStripMenuItem.CheckState = CheckState.Checked
             ' The filter is set after the dialog has closed, so it applies from the next time the
             ' dialog opens.
-            TextrueOpenFileDialog.Filter = "All Picture Files|*.bmp;*.png;*.jpeg;*.jpg;*.tif;*.tiff|JPEG Files (*.jpeg;*.jpg)|*.jpeg;*.jpg|PNG Files (*.PNG)|*.PNG|Bitmap Files (*.bmp)|*.bmp|All Files|*.*"
+            TextureOpenFileDialog.Filter = "All Picture Files|*.bmp;*.png;*.jpeg;*.jpg;*.tif;*.tiff|JPEG Files (*.jpeg;*.jpg)|*.jpeg;*.jpg|PNG Files (*.PNG)|*.PNG|Bitmap Files (*.bmp)|*.bmp|All Files|*.*"
             Try
-                textrueImg = Image.FromFile(TextrueOpenFileDialog.FileName)
-                ToolStripStyle.Image = textrueImg
+                textureImg = Image.FromFile(TextureOpenFileDialog.FileName)
+                ToolStripStyle.Image = textureImg
                 myStyle = "Texture"
             Catch ex As Exception
                 Status1.Text = "Error: " & ex.Message
@@ -550,12 +550,12 @@ Partial Public Class MDIParent1
         SelectRect.Height = Form1.Pic1.Image.Height
         ' Width and height are reduced by 2 so the outline's right and bottom edges fall on pixels
         ' inside the image.
-        Dim rr As New Rectangle(x1, y1, x2 - 2, y2 - 2)
+        Dim outline As New Rectangle(x1, y1, x2 - 2, y2 - 2)
         dashPen.DashStyle = Drawing2D.DashStyle.Dash
         dashPen.Color = Color.Silver
         ' Drawn directly on the control, so the outline is lost at the next repaint.
         Using screen As Graphics = Form1.Pic1.CreateGraphics
-            screen.DrawRectangle(dashPen, rr)
+            screen.DrawRectangle(dashPen, outline)
         End Using
     End Sub
 End Class

@@ -115,6 +115,6 @@ Partial Public Class MDIParent1
     ''' A second dialog keeps the texture filter and folder apart from those used for opening
     ''' images, so choosing a texture does not change what the main open dialog shows next.
     ''' </summary>
-    Dim TextrueOpenFileDialog As New System.Windows.Forms.OpenFileDialog
+    Dim TextureOpenFileDialog As New System.Windows.Forms.OpenFileDialog
 
 End Class

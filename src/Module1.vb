@@ -21,8 +21,8 @@ Module Module1
     Public OffsetX, OffsetY As Integer
     Public bmap As Bitmap
     Public zoomFactor As Double
-    Public OrginalImgWidth As Integer
-    Public OrginalImgHeight As Integer
+    Public OriginalImgWidth As Integer
+    Public OriginalImgHeight As Integer
 
     '===================History==================
     Public Sub AddtoHistory(ByVal HistoryName As String)
@@ -30,8 +30,8 @@ Module Module1
         isSaved = False
         ' The counter is raised before saving, so the first snapshot is 1.pic and file names are
         ' not reused within a run.
-        historyNumbber = historyNumbber + 1
-        Form1.Pic1.Image.Save(historyPath & "/Photo/" & historyNumbber & ".pic")
+        historyNumber = historyNumber + 1
+        Form1.Pic1.Image.Save(historyPath & "/Photo/" & historyNumber & ".pic")
 
         ' Entries after the one shown were undone, so a new edit drops them.
         While frmHistory.ListName.Items.Count > frmHistory.ListName.SelectedIndex + 1
@@ -40,7 +40,7 @@ Module Module1
         End While
 
         ' Paths and names are always added together, keeping both lists index-aligned.
-        frmHistory.ListHistory.Items.Add(historyPath & "/Photo/" & historyNumbber & ".pic")
+        frmHistory.ListHistory.Items.Add(historyPath & "/Photo/" & historyNumber & ".pic")
 
         frmHistory.ListName.Items.Add(HistoryName)
 
@@ -93,8 +93,8 @@ Module Module1
     Public myBrush, myBackBrush As Brush
     Public Fill, Regular, Shadow, Reflect As Boolean
     Public myStyle As String
-    Public textrueImg As Image
-    Public historyNumbber As Integer
+    Public textureImg As Image
+    Public historyNumber As Integer
     Public myPen As Pen
     Public gradBrush As System.Drawing.Drawing2D.LinearGradientBrush
     Public rect As Rectangle

@@ -31,7 +31,7 @@ Public Class ImageTests
         NewPicture(40, 30)
         Paint(Color.Red, New Rectangle(0, 0, 10, 10))
         myColor = Color.Red
-        Main().MakeTransToolSMenuItem.PerformClick()
+        Main().MakeTransToolStripMenuItem.PerformClick()
         Assert.Equal(0, Pixel(5, 5).A)
         Assert.Equal(Color.White.ToArgb, Pixel(20, 20).ToArgb)
     End Sub
@@ -88,7 +88,7 @@ Public Class ImageTests
         Assert.Equal(New Size(300, 150), Doc().Pic1.Size)
         Mouse("Move", 150, 75, MouseButtons.None)
         Assert.Equal("100, 50", Main().ToolStripStatusLbXY.Text)
-        Main().OuToolStripMenuItem.PerformClick()
+        Main().OutToolStripMenuItem.PerformClick()
         Assert.Equal(New Size(250, 125), Doc().Pic1.Size)
         Main().NormalToolStripMenuItem.PerformClick()
         Assert.Equal(New Size(200, 100), Doc().Pic1.Size)
