@@ -278,7 +278,6 @@ Public Class Form1
 
                 Case "Ellipse"
                     Pic1.Refresh() : Pic1.CreateGraphics.DrawRectangle(dashPen, SelectRect)
-                    myPen = New Pen(myColor)
                     myPen = New Pen(myColor, MDIParent1.SizeBox.Text)
                     ' This rect is the shared one MouseUp draws from, not the local declared in
                     ' the Crop case, which is scoped to that case. It is normalised so width and

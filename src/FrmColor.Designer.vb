@@ -32,7 +32,7 @@ Partial Class FrmColor
 		Me.TxtRed = New System.Windows.Forms.TextBox
 		Me.TxtAlpha = New System.Windows.Forms.TextBox
 		Me.ColorBox = New System.Windows.Forms.PictureBox
-		Me.ContxtMenuColorBox = New System.Windows.Forms.ContextMenuStrip(Me.components)
+		Me.ContextMenuColorBox = New System.Windows.Forms.ContextMenuStrip(Me.components)
 		Me.CopyColorMenuItem = New System.Windows.Forms.ToolStripMenuItem
 		Me.BlueBar = New System.Windows.Forms.TrackBar
 		Me.GreenBar = New System.Windows.Forms.TrackBar
@@ -118,7 +118,7 @@ Partial Class FrmColor
 		Me.ColorTab.SuspendLayout()
 		Me.TabPage1.SuspendLayout()
 		CType(Me.ColorBox, System.ComponentModel.ISupportInitialize).BeginInit()
-		Me.ContxtMenuColorBox.SuspendLayout()
+		Me.ContextMenuColorBox.SuspendLayout()
 		CType(Me.BlueBar, System.ComponentModel.ISupportInitialize).BeginInit()
 		CType(Me.GreenBar, System.ComponentModel.ISupportInitialize).BeginInit()
 		CType(Me.RedBar, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -294,18 +294,18 @@ Partial Class FrmColor
 		'
 		Me.ColorBox.BackColor = System.Drawing.Color.Black
 		Me.ColorBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-		Me.ColorBox.ContextMenuStrip = Me.ContxtMenuColorBox
+		Me.ColorBox.ContextMenuStrip = Me.ContextMenuColorBox
 		Me.ColorBox.Location = New System.Drawing.Point(6, 6)
 		Me.ColorBox.Name = "ColorBox"
 		Me.ColorBox.Size = New System.Drawing.Size(24, 24)
 		Me.ColorBox.TabIndex = 21
 		Me.ColorBox.TabStop = False
 		'
-		'ContxtMenuColorBox
+		'ContextMenuColorBox
 		'
-		Me.ContxtMenuColorBox.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CopyColorMenuItem})
-		Me.ContxtMenuColorBox.Name = "ContxtMenuColorBox"
-		Me.ContxtMenuColorBox.Size = New System.Drawing.Size(171, 26)
+		Me.ContextMenuColorBox.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CopyColorMenuItem})
+		Me.ContextMenuColorBox.Name = "ContextMenuColorBox"
+		Me.ContextMenuColorBox.Size = New System.Drawing.Size(171, 26)
 		'
 		'CopyColorMenuItem
 		'
@@ -1198,7 +1198,7 @@ Partial Class FrmColor
 		Me.TabPage1.ResumeLayout(False)
 		Me.TabPage1.PerformLayout()
 		CType(Me.ColorBox, System.ComponentModel.ISupportInitialize).EndInit()
-		Me.ContxtMenuColorBox.ResumeLayout(False)
+		Me.ContextMenuColorBox.ResumeLayout(False)
 		CType(Me.BlueBar, System.ComponentModel.ISupportInitialize).EndInit()
 		CType(Me.GreenBar, System.ComponentModel.ISupportInitialize).EndInit()
 		CType(Me.RedBar, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1368,6 +1368,6 @@ Partial Class FrmColor
 	Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
 	Friend WithEvents EraserColor As System.Windows.Forms.PictureBox
 	Friend WithEvents TxtHex As System.Windows.Forms.TextBox
-	Friend WithEvents ContxtMenuColorBox As System.Windows.Forms.ContextMenuStrip
+	Friend WithEvents ContextMenuColorBox As System.Windows.Forms.ContextMenuStrip
 	Friend WithEvents CopyColorMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -253,8 +253,8 @@ Partial Public Class MDIParent1
         Reflect = False
         RegularToolStripMenuItem.CheckState = CheckState.Checked
         myBackBrush = Brushes.Gray
-        OpenFileDialog.InitialDirectory() = My.Computer.FileSystem.SpecialDirectories.MyDocuments
-        SaveFileDialog1.InitialDirectory() = My.Computer.FileSystem.SpecialDirectories.MyDocuments
+        OpenFileDialog.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
+        SaveFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         myTool = "Cursor"
         With FrmCEffect
             .MdiParent = Me

@@ -26,7 +26,7 @@ Partial Class frmCrop
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.BuOK = New System.Windows.Forms.Button()
+        Me.ButOK = New System.Windows.Forms.Button()
         Me.NumerictxtX = New System.Windows.Forms.NumericUpDown()
         Me.NumerictxtY = New System.Windows.Forms.NumericUpDown()
         Me.NumerictxtWidth = New System.Windows.Forms.NumericUpDown()
@@ -73,14 +73,14 @@ Partial Class frmCrop
         Me.Label4.TabIndex = 2
         Me.Label4.Text = "Width:"
         '
-        'BuOK
+        'ButOK
         '
-        Me.BuOK.Location = New System.Drawing.Point(165, 88)
-        Me.BuOK.Name = "BuOK"
-        Me.BuOK.Size = New System.Drawing.Size(75, 23)
-        Me.BuOK.TabIndex = 8
-        Me.BuOK.Text = "&OK"
-        Me.BuOK.UseVisualStyleBackColor = True
+        Me.ButOK.Location = New System.Drawing.Point(165, 88)
+        Me.ButOK.Name = "ButOK"
+        Me.ButOK.Size = New System.Drawing.Size(75, 23)
+        Me.ButOK.TabIndex = 8
+        Me.ButOK.Text = "&OK"
+        Me.ButOK.UseVisualStyleBackColor = True
         '
         'NumerictxtX
         '
@@ -119,7 +119,7 @@ Partial Class frmCrop
         Me.Controls.Add(Me.NumerictxtWidth)
         Me.Controls.Add(Me.NumerictxtY)
         Me.Controls.Add(Me.NumerictxtX)
-        Me.Controls.Add(Me.BuOK)
+        Me.Controls.Add(Me.ButOK)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Label2)
@@ -145,7 +145,7 @@ Partial Class frmCrop
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents BuOK As System.Windows.Forms.Button
+    Friend WithEvents ButOK As System.Windows.Forms.Button
     Friend WithEvents NumerictxtX As System.Windows.Forms.NumericUpDown
     Friend WithEvents NumerictxtY As System.Windows.Forms.NumericUpDown
     Friend WithEvents NumerictxtWidth As System.Windows.Forms.NumericUpDown

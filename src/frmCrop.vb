@@ -34,7 +34,7 @@ Public Class frmCrop
 
     End Sub
 
-    Private Sub BuOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BuOK.Click
+    Private Sub ButOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButOK.Click
 
         ' m_X2 and m_Y2 hold a width and height here, not a second corner.
         m_X1 = NumerictxtX.Text

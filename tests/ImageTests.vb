@@ -73,7 +73,7 @@ Public Class ImageTests
             Assert.Equal({30D, 20D}, {.NumerictxtX.Value, .NumerictxtY.Value})
             .NumerictxtWidth.Value = 50
             .NumerictxtHeight.Value = 40
-            .BuOK.PerformClick()
+            .ButOK.PerformClick()
         End With
         Assert.Equal(New Size(50, 40), Doc().Pic1.Image.Size)
         Assert.Equal(Color.Red.ToArgb, Pixel(10, 5).ToArgb)
